@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents fbDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents TXTFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HTMLFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CSVFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents sfDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents XMLFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopyPathToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbFilter As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ttFilter As System.Windows.Forms.ToolTip
+    Friend WithEvents bApplyFilter As System.Windows.Forms.Button
+    Friend WithEvents lbFolder As System.Windows.Forms.DataGridView
+    Friend WithEvents cbShowFolder As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RenameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveAllFilesWithExtensionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RenameAllFilesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyFolderToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyFilesWithExtensionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveAllFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OpenPathToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SimpleTxtFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TreeStructuredTxtFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents SpecialFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllUsersApplicationDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CurrentUserApplicationDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesktopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyDocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyMusicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgramFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgramsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TempToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectedFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton4 As System.Windows.Forms.ToolStripDropDownButton
+End Class

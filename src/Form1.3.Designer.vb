@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SelectFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectSpecialFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesktopToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyMusicToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgramFilesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgramsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TempToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyPicturesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyPicturesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoveAllImagesToMyPictureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyAllImagesToMyPictureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResizeImagesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompareFolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtFilter As System.Windows.Forms.ComboBox
+    Friend WithEvents MoveAllImagesToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyAllImagesToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lCHeck As System.Windows.Forms.LinkLabel
+    Friend WithEvents lUncheck As System.Windows.Forms.LinkLabel
+    Friend WithEvents id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents check As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents nomeFile As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents sizeFile As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents extFile As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents typeImage As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents lastaccFile As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Creation As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lGoBack As System.Windows.Forms.LinkLabel
+    Friend WithEvents lGoToParent As System.Windows.Forms.LinkLabel
+    Friend WithEvents tbCBFavouritesFolder2 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tbCBFavouritesFolder1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents cmFileList As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmFLOpenFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cbSelectDriver As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cbOpenDriver As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents CopyStringToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

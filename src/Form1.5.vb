@@ -712,7 +712,7 @@ Partial Public Class Form1
     ' CREATE FOLDER FROM TEXT LIST
     Private Sub CreateFoldersFromTextListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateFoldersFromTextListToolStripMenuItem.Click
 
-        frmMkFolderFrmTxt.Show()
+        frmMakeNFoldervb.Show()
 
     End Sub
 

@@ -9,6 +9,11 @@ Public Class Utils
     End Enum
 
     ''' <summary>
+    ''' The image patterns that the image jobs work on.
+    ''' </summary>
+    Public Shared ReadOnly estensioniImmagini As String() = {"*.jpg", "*.gif", "*.jpeg", "*.png", "*.bmp"}
+
+    ''' <summary>
     ''' Divides by 1024 per unit step and Math.Round rounds halves to even, so for "Mb" 1536 becomes
     ''' 2 and 2560 also becomes 2.
     ''' </summary>

@@ -17,10 +17,10 @@ Public Class frmCompareFolders
 
     Private Sub frmCompareFolders_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Load source folder from left panel 
-        If Not [String].IsNullOrEmpty(Form1.percorsoFolder.getPath) Then
+        If Not [String].IsNullOrEmpty(Form1.percorsoFolder) Then
             ' The left folder defaults to the path chosen in Form1. The right folder must be
             ' picked here.
-            Me.leftFolderPath = Form1.percorsoFolder.getPath
+            Me.leftFolderPath = Form1.percorsoFolder
         End If
     End Sub
 

@@ -22,14 +22,14 @@ Public Class frmOperationByRegularExpression
                 Try
                     ' The form closes only on success; if the call throws, the message goes to the
                     ' console and the form stays open for another try.
-                    MsgBox(utils.operateOnFileByRegularExpression(Form1.percorsoFolder.getPath(), txtPattern.Text, "", Utils.OperationOnRegularExpression.delete, False) & " files done")
+                    MsgBox(utils.operateOnFileByRegularExpression(Form1.percorsoFolder, txtPattern.Text, "", Utils.OperationOnRegularExpression.delete, False) & " files done")
                     Me.Close()
                 Catch ex As Exception
                     Console.WriteLine(ex.Message)
                 End Try
             ElseIf txtDestionationFolder.Text <> "" Then
                 Try
-                    MsgBox(utils.operateOnFileByRegularExpression(Form1.percorsoFolder.getPath(), txtPattern.Text, txtDestionationFolder.Text, Utils.OperationOnRegularExpression.move, False) & " files done")
+                    MsgBox(utils.operateOnFileByRegularExpression(Form1.percorsoFolder, txtPattern.Text, txtDestionationFolder.Text, Utils.OperationOnRegularExpression.move, False) & " files done")
                     Me.Close()
                 Catch ex As Exception
                     Console.WriteLine(ex.Message)

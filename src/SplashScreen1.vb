@@ -1,0 +1,9 @@
+Public NotInheritable Class SplashScreen1
+
+    'mostra titolo e versione del programma durante l'avvio
+    Private Sub SplashScreen1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ApplicationTitle.Text = My.Application.Info.Title
+        Version.Text = "Version " & My.Application.Info.Version.ToString(2)
+    End Sub
+
+End Class

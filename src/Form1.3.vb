@@ -510,8 +510,8 @@ Partial Public Class Form1
         tbCBFavouritesFolder1.Items.Add(My.Settings.favName4)
         tbCBFavouritesFolder1.Items.Add(My.Settings.favName5)
         tbCBFavouritesFolder1.Items.Add(My.Settings.favName6)
-        tbCBFavouritesFolder1.Items.Add(My.Settings.favName8)
         tbCBFavouritesFolder1.Items.Add(My.Settings.favName7)
+        tbCBFavouritesFolder1.Items.Add(My.Settings.favName8)
         tbCBFavouritesFolder1.Items.Add(My.Settings.favName9)
         tbCBFavouritesFolder1.Items.Add(My.Settings.favName10)
 
@@ -521,8 +521,8 @@ Partial Public Class Form1
         tbCBFavouritesFolder2.Items.Add(My.Settings.favName4)
         tbCBFavouritesFolder2.Items.Add(My.Settings.favName5)
         tbCBFavouritesFolder2.Items.Add(My.Settings.favName6)
-        tbCBFavouritesFolder2.Items.Add(My.Settings.favName8)
         tbCBFavouritesFolder2.Items.Add(My.Settings.favName7)
+        tbCBFavouritesFolder2.Items.Add(My.Settings.favName8)
         tbCBFavouritesFolder2.Items.Add(My.Settings.favName9)
         tbCBFavouritesFolder2.Items.Add(My.Settings.favName10)
 

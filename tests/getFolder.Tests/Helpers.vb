@@ -1,0 +1,77 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shared test helpers: the program's own forms, scratch folders, and a timer that answers the
+''' modal dialogs a job opens.
+''' </summary>
+Module Helpers
+
+    Function Forms() As Global.getFolder.My.MyProject.MyForms
+        Return Global.getFolder.My.MyProject.Forms
+    End Function
+
+    ''' <summary>The main window as the program creates it, shown so that its Load has run.</summary>
+    Function MainWindow() As Global.getFolder.Form1
+        Dim form = Forms().Form1
+        If Not form.Visible Then form.Show()
+        Return form
+    End Function
+
+    ''' <summary>A new empty folder under the temp folder, holding the given files (name, text).</summary>
+    Function NewFolder(ParamArray files() As String) As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "getFolderTest_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        For i = 0 To files.Length - 1 Step 2
+            File.WriteAllText(Path.Combine(folder, files(i)), files(i + 1))
+        Next
+        Return folder
+    End Function
+
+    ''' <summary>Lists a folder in the main window as Folder -> Select folder does.</summary>
+    Function ListFolder(folder As String) As Global.getFolder.Form1
+        Dim form = MainWindow()
+        form.percorsoFolder = folder
+        form.ottieniStruttura()
+        Return form
+    End Function
+
+    Function RowNamed(form As Global.getFolder.Form1, name As String) As DataGridViewRow
+        Return form.lbFolder.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = name)
+    End Function
+
+    ''' <summary>
+    ''' Runs a job while a timer answers its dialogs: a message box is closed with its first button
+    ''' (OK or Yes) and its text kept; a folder or file dialog answers OK with the given path.
+    ''' Returns the texts of the message boxes.
+    ''' </summary>
+    Function Answering(job As Action, Optional chosenPath As String = Nothing) As List(Of String)
+        Dim messages As New List(Of String)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                    If f.GetType().Name = "MessageBoxForm" Then
+                        messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
+                        CType(f.GetType().GetField("buttons", flags).GetValue(f), Button())(0).PerformClick()
+                    ElseIf f.GetType().Name = "DialogForm" Then
+                        Dim owner = f.GetType().GetField("owner", flags).GetValue(f)
+                        If TypeOf owner Is FolderBrowserDialog Then CType(owner, FolderBrowserDialog).SelectedPath = chosenPath
+                        If TypeOf owner Is FileDialog Then CType(owner, FileDialog).FileName = chosenPath
+                        f.DialogResult = DialogResult.OK
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            job()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return messages
+    End Function
+
+End Module

@@ -1,0 +1,16 @@
+Public Class MainWindowTests
+
+    <Fact>
+    Sub ListsEachFileOfTheChosenFolderWithSizeAndExtension()
+        Dim folder = NewFolder("a.txt", New String("x"c, 3000), "b.png", "")
+        Dim form = ListFolder(folder)
+
+        Assert.Equal(2, form.lbFolder.Rows.Count)
+        Dim row = RowNamed(form, "a.txt")
+        Assert.Equal("3 Kb", row.Cells(3).Value)
+        Assert.Equal(".txt", row.Cells(4).Value)
+        Assert.Equal(".png", RowNamed(form, "b.png").Cells(4).Value)
+        Assert.EndsWith("Item(s) in folder: 2", form.tsLabel.Text)
+    End Sub
+
+End Class

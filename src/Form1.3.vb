@@ -91,8 +91,8 @@ Partial Public Class Form1
         lblFolder2.Items.Clear()
         lblFolder2.Text = percorsoFolder
         'crea la combobox del percorso parent della folder corrente
-        For p As Integer = percorsoFolder.Length - 1 To 4 Step -1
-            If percorsoFolder(p) = "\" Then
+        For p As Integer = percorsoFolder.Length - 1 To Path.GetPathRoot(percorsoFolder).Length + 1 Step -1
+            If percorsoFolder(p) = "\" Or percorsoFolder(p) = Path.DirectorySeparatorChar Then
                 lblFolder2.Items.Add(percorsoFolder.Substring(0, p).ToString)
             End If
         Next
@@ -100,7 +100,7 @@ Partial Public Class Form1
         'aggiunge gli elementi alla combobox. Se c'è una "\" esce dal
         'ciclo della for. Altrimenti esce senza considerare la "\" e 
         'aggiunge gli ultimi caratteri
-        lblFolder2.Items.Add(percorsoFolder.Substring(0, 3).ToString)
+        lblFolder2.Items.Add(percorsoFolder.Substring(0, Path.GetPathRoot(percorsoFolder).Length).ToString)
 
         ' A root such as "C:\" already ends in a backslash, so only longer paths get one appended.
         ' This keeps pFolder usable as a prefix for a child name.
@@ -158,11 +158,11 @@ Partial Public Class Form1
         Dim result As String = ""
 
         Try
-            ' The scan starts at Length-2, so a trailing backslash is never chosen as the
-            ' separator. "C:\Users\docs" gives "docs". Nothing is returned when no backslash
-            ' follows index 0.
+            ' The scan starts at Length-2, so a trailing separator is never chosen. "\" and the
+            ' system's own separator both count. "C:\Users\docs" gives "docs". Nothing is
+            ' returned when no separator follows index 0.
             For pos = percorso.Length - 2 To 1 Step -1
-                If percorso(pos) = "\" Then
+                If percorso(pos) = "\" Or percorso(pos) = Path.DirectorySeparatorChar Then
                     result = percorso.Substring(pos + 1, percorso.Length - pos - 1)
                     Return result
                 End If
@@ -175,11 +175,11 @@ Partial Public Class Form1
     End Function
 
     'funzione che copia i file con una determinata estensione
-    'dalla cartella mostrata nella griglia verso la cartella My_pictures
-    Public Function copiaFile(ByVal estensione As String, ByVal percorso As String)
+    'dalla cartella mostrata nella griglia verso la cartella di destinazione (My_pictures se non indicata)
+    Public Function copiaFile(ByVal estensione As String, ByVal percorso As String, Optional ByVal folder As String = Nothing)
 
         Try
-            Dim folder As String = My.Computer.FileSystem.SpecialDirectories.MyPictures
+            If folder Is Nothing Then folder = My.Computer.FileSystem.SpecialDirectories.MyPictures
             'popola la lista filtrandola con l'estensione scelta
             Dim listaFile As String() = Directory.GetFiles(percorso, estensione)
 
@@ -187,7 +187,7 @@ Partial Public Class Form1
             Dim strItem As String
 
             For Each strItem In listaFile
-                ' File.Copy does not overwrite here. A name already in Pictures raises an error,
+                ' File.Copy does not overwrite here. A name already in the destination raises an error,
                 ' and the Catch returns Nothing. Files copied before the error stay copied.
                 System.IO.File.Copy(strItem, folder + "\" + Path.GetFileName(strItem))
                 item += 1
@@ -384,15 +384,15 @@ Partial Public Class Form1
         Dim result As String
         Dim indice As Integer
         Try
-            ' The index-2 test comes before the backslash test, so the drive root keeps its
-            ' trailing backslash. "C:\a\b" gives "C:\a", "C:\a" gives "C:\", and "C:\" returns
-            ' itself.
-            For indice = percorso.Length - 1 To 1 Step -1
-                If indice = 2 Then
+            ' The root test (index 2 for a drive root) comes before the separator test, so the
+            ' root keeps its trailing separator. "C:\a\b" gives "C:\a", "C:\a" gives "C:\", and
+            ' "C:\" returns itself; "/a" gives "/".
+            For indice = percorso.Length - 1 To 0 Step -1
+                If indice = Path.GetPathRoot(percorso).Length - 1 Then
                     result = percorso.Substring(0, indice + 1)
                     Return result
                 End If
-                If percorso(indice).ToString = "\" Then
+                If percorso(indice).ToString = "\" Or percorso(indice) = Path.DirectorySeparatorChar Then
                     result = percorso.Substring(0, indice)
                     Return result
                 End If
@@ -465,10 +465,6 @@ Partial Public Class Form1
 
     'funzioni allo startup del programma
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-        'non ancora implementata
-        TreeStructuredTxtFileToolStripMenuItem.Visible = False
-        CompareFolderToolStripMenuItem.Visible = False
 
         'load size data
         Me.Size = My.Settings.formSize

@@ -259,6 +259,20 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Copies the listed folder, with its contents, into a folder the user picks.
+    ''' </summary>
+    Private Sub CopyFolderToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyFolderToToolStripMenuItem.Click
+        If fbDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Try
+                My.Computer.FileSystem.CopyDirectory(percorsoFolder, Path.Combine(fbDialog.SelectedPath, getFolderName(percorsoFolder)))
+                MsgBox("Folder Copied")
+            Catch
+                MsgBox("Error")
+            End Try
+        End If
+    End Sub
+
     Private Sub OpenPathToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenPathToolStripMenuItem.Click
         If percorsoFolder <> "" Then
             ' Process.Start on a folder path opens the folder in the Windows shell.
@@ -353,7 +367,7 @@ Partial Public Class Form1
                 PrintLine(1, percorsoFolder)
                 PrintLine(1, rigaDaStampare2)
 
-                For cch = 0 To lbFolder.Rows.Count - 2
+                For cch = 0 To lbFolder.Rows.Count - 1
                     rigaDaStampare = "     |-- " & lbFolder.Rows(cch).Cells(2).Value
                     PrintLine(1, rigaDaStampare)
                 Next cch

@@ -21,11 +21,11 @@ Partial Public Class Form1
                 conta = 0
                 ' copiaFile returns how many files it handled, so the five patterns add up to one
                 ' total.
-                conta = copiaFile("*.jpg", fbDialog.SelectedPath)
-                conta += copiaFile("*.gif", fbDialog.SelectedPath)
-                conta += copiaFile("*.jpeg", fbDialog.SelectedPath)
-                conta += copiaFile("*.png", fbDialog.SelectedPath)
-                conta += copiaFile("*.bmp", fbDialog.SelectedPath)
+                conta = copiaFile("*.jpg", percorsoFolder, fbDialog.SelectedPath)
+                conta += copiaFile("*.gif", percorsoFolder, fbDialog.SelectedPath)
+                conta += copiaFile("*.jpeg", percorsoFolder, fbDialog.SelectedPath)
+                conta += copiaFile("*.png", percorsoFolder, fbDialog.SelectedPath)
+                conta += copiaFile("*.bmp", percorsoFolder, fbDialog.SelectedPath)
                 MsgBox(conta & " files copied")
 
             Catch ex As Exception

@@ -72,6 +72,10 @@ Partial Public Class Form1
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs)
     End Sub
 
+    Private Sub CompareFolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CompareFolderToolStripMenuItem.Click
+        frmCompareFolders.Show()
+    End Sub
+
     Private Sub SearchAndReplaceInFilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SearchAndReplaceInFilesToolStripMenuItem.Click
         My.Forms.frmSearchReplaceInFile.Show()
     End Sub

@@ -1235,6 +1235,7 @@ Partial Class Form1
         resources.ApplyResources(Me.lblFolder2, "lblFolder2")
         Me.lblFolder2.BackgroundImage = Nothing
         Me.lblFolder2.Font = Nothing
+        Me.lblFolder2.ContextMenuStrip = Me.cmStrip
         Me.lblFolder2.FormattingEnabled = True
         Me.lblFolder2.Name = "lblFolder2"
         Me.ttFilter.SetToolTip(Me.lblFolder2, resources.GetString("lblFolder2.ToolTip"))

@@ -21,6 +21,7 @@ Public Class frmCompareFolders
             ' The left folder defaults to the path chosen in Form1. The right folder must be
             ' picked here.
             Me.leftFolderPath = Form1.percorsoFolder
+            Me.txtLeftFolderPath.Text = Me.leftFolderPath
         End If
     End Sub
 

@@ -41,6 +41,23 @@ Module Helpers
         Return form.lbFolder.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = name)
     End Function
 
+    Function Settings() As Global.getFolder.My.MySettings
+        Return Global.getFolder.My.MySettings.Default
+    End Function
+
+    ''' <summary>Calls a form's private event handler, as a click that has no public trigger does.</summary>
+    Sub Raise(target As Form, handler As String, ParamArray args() As Object)
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    ''' <summary>Draws a width x height image and saves it in the given format.</summary>
+    Sub DrawImage(file As String, width As Integer, height As Integer, format As Imaging.ImageFormat)
+        Using image As New Bitmap(width, height), g = Graphics.FromImage(image)
+            g.Clear(Color.CornflowerBlue)
+            image.Save(file, format)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Runs a job while a timer answers its dialogs: a message box is closed with its first button
     ''' (OK or Yes) and its text kept; a folder or file dialog answers OK with the given path.
@@ -58,9 +75,13 @@ Module Helpers
                         CType(f.GetType().GetField("buttons", flags).GetValue(f), Button())(0).PerformClick()
                     ElseIf f.GetType().Name = "DialogForm" Then
                         Dim owner = f.GetType().GetField("owner", flags).GetValue(f)
-                        If TypeOf owner Is FolderBrowserDialog Then CType(owner, FolderBrowserDialog).SelectedPath = chosenPath
-                        If TypeOf owner Is FileDialog Then CType(owner, FileDialog).FileName = chosenPath
-                        f.DialogResult = DialogResult.OK
+                        If TypeOf owner Is FileDialog Then
+                            CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(owner), ComboBox).Text = chosenPath
+                            CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(owner), Button).PerformClick()
+                        Else
+                            CType(owner, FolderBrowserDialog).SelectedPath = chosenPath
+                            f.DialogResult = DialogResult.OK
+                        End If
                     End If
                 Next
             End Sub

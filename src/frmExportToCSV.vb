@@ -43,8 +43,9 @@ Public Class frmExportToCSV
                 End If
                 If cb3.Checked Then tempStr = tempStr & Form1.lbFolder.Rows(i).Cells(3).Value & sChar
                 If cb4.Checked Then tempStr = tempStr & Form1.lbFolder.Rows(i).Cells(4).Value & sChar
-                If cb6.Checked Then tempStr = tempStr & Form1.lbFolder.Rows(i).Cells(6).Value & sChar
-                If cb7.Checked Then tempStr = tempStr & Form1.lbFolder.Rows(i).Cells(7).Value & sChar
+                If cb5.Checked Then tempStr = tempStr & Form1.lbFolder.Rows(i).Cells(6).Value & sChar
+                If cb6.Checked Then tempStr = tempStr & Form1.lbFolder.Rows(i).Cells(7).Value & sChar
+                If cb7.Checked Then tempStr = tempStr & Form1.lbFolder.Rows(i).Cells(8).Value & sChar
 
                 ' Drops the trailing separator, so with ";" the line "12;a.txt;" becomes
                 ' "12;a.txt".

@@ -1,0 +1,183 @@
+Imports System.Xml.Linq
+
+''' <summary>The rules of the jobs that the first version already had: filters, exports, file jobs.</summary>
+Public Class ExistingJobsTests
+
+    Private Function Names(folder As String) As IEnumerable(Of String)
+        Return Directory.GetFileSystemEntries(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n)
+    End Function
+
+    Private Function GridNames(form As Global.getFolder.Form1) As IEnumerable(Of String)
+        Return form.lbFolder.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).OrderBy(Function(n) n)
+    End Function
+
+    <Fact>
+    Sub ApplyFilterListsTheFilesOfEachPatternSeparatedBySemicolons()
+        Dim form = ListFolder(NewFolder("a.txt", "a", "b.png", "b", "c.log", "c"))
+        form.cbFilter.Checked = True
+        form.txtFilter.Text = "*.txt;*.png"
+        form.bApplyFilter.PerformClick()
+        form.cbFilter.Checked = False
+
+        Assert.Equal({"a.txt", "b.png"}, GridNames(form))
+    End Sub
+
+    <Fact>
+    Sub CleanFiltersListOnlyEmptyFilesAndEmptyFolders()
+        Dim folder = NewFolder("empty.txt", "", "full.txt", "x")
+        Directory.CreateDirectory(Path.Combine(folder, "hollow"))
+        Directory.CreateDirectory(Path.Combine(folder, "filled"))
+        File.WriteAllText(Path.Combine(folder, "filled", "f.txt"), "f")
+        Dim form = ListFolder(folder)
+
+        form.FilterFilesWithLenght0ToolStripMenuItem.PerformClick()
+        Assert.Equal({"empty.txt"}, GridNames(form))
+        form.FilterEmptyFoldersToolStripMenuItem.PerformClick()
+        Assert.Equal({"hollow"}, GridNames(form))
+    End Sub
+
+    <Fact>
+    Sub RemoveCheckedFilesDeletesOnlyTheTickedRows()
+        Dim folder = NewFolder("a.txt", "a", "b.txt", "b")
+        Dim form = ListFolder(folder)
+        RowNamed(form, "b.txt").Cells(1).Value = False
+
+        Dim messages = Answering(Sub() form.RemoveAllFilesToolStripMenuItem.PerformClick())
+        Assert.Equal({"Remove all checked files?", "1 file(s) deleted"}, messages)
+        Assert.Equal({"b.txt"}, Names(folder))
+        Assert.Equal({"b.txt"}, GridNames(form))
+    End Sub
+
+    <Fact>
+    Sub CopyFilesWithExtensionAndMoveImagesTakeOnlyTheirFiles()
+        Dim folder = NewFolder("a.txt", "a", "b.log", "b")
+        Global.getFolder.Tests.Helpers.DrawImage(Path.Combine(folder, "p.png"), 4, 4, Imaging.ImageFormat.Png)
+        Dim copies = NewFolder()
+        Dim moved = NewFolder()
+        Dim form = ListFolder(folder)
+        form.cbFilter.Checked = True
+        form.txtFilter.Text = "*.txt"
+        Answering(Sub() form.CopyFilesWithExtensionToolStripMenuItem.PerformClick(), copies)
+        form.cbFilter.Checked = False
+        Assert.Equal({"a.txt"}, Names(copies))
+
+        Assert.Equal({"1 files moved"}, Answering(Sub() form.MoveAllImagesToToolStripMenuItem.PerformClick(), moved))
+        Assert.Equal({"p.png"}, Names(moved))
+        Assert.Equal({"a.txt", "b.log"}, Names(folder))
+    End Sub
+
+    <Fact>
+    Sub XmlAndHtmlExportsWriteEachRowWithTheChosenCells()
+        Dim folder = NewFolder("a.txt", New String("x"c, 3000), "b.txt", "b")
+        Dim form = ListFolder(folder)
+        Dim xmlTarget = NewFolder()
+        Answering(Sub() form.XMLFileToolStripMenuItem.PerformClick(), Path.Combine(xmlTarget, "list"))
+        Dim xml = XDocument.Load(Directory.GetFiles(xmlTarget).Single())
+        Assert.Equal(folder, xml.Root.Attribute("path").Value)
+        Assert.Equal({"a.txt", "b.txt"}, xml.Root.Elements("file").Select(Function(f) f.Element("name").Value).OrderBy(Function(n) n))
+
+        Settings().exportFile = True
+        Settings().exportExtension = True
+        Settings().exportSize = False
+        Try
+            Dim htmlTarget = NewFolder()
+            Answering(Sub() form.HTMLFileToolStripMenuItem.PerformClick(), Path.Combine(htmlTarget, "list"))
+            Dim html = File.ReadAllText(Directory.GetFiles(htmlTarget).Single())
+            Assert.Contains("<td>a.txt</td>", html)
+            Assert.Contains("<td>.txt</td>", html)
+            Assert.DoesNotContain("<td>3 Kb</td>", html)
+        Finally
+            Settings().exportSize = True
+        End Try
+    End Sub
+
+    <Fact>
+    Sub CsvExportWritesTheTickedColumnsInOrder()
+        Dim folder = NewFolder("a.txt", New String("x"c, 3000))
+        Dim form = ListFolder(folder)
+        form.CSVFileToolStripMenuItem.PerformClick()
+        Dim csv = Forms().frmExportToCSV
+        csv.cb2.Checked = True
+        csv.cb3.Checked = True
+        csv.cb7.Checked = True
+        Dim target = NewFolder()
+
+        Answering(Sub() csv.Button2.PerformClick(), Path.Combine(target, "list"))
+        Assert.Equal("a.txt;3 Kb;" & CInt(File.GetAttributes(Path.Combine(folder, "a.txt"))), File.ReadAllLines(Directory.GetFiles(target).Single())(0))
+        csv.Close()
+    End Sub
+
+    <Fact>
+    Sub PlaylistListsOnlyTheTickedMp3Files()
+        Dim folder = NewFolder("one.mp3", "1", "two.mp3", "2", "three.wav", "3")
+        Dim form = ListFolder(folder)
+        RowNamed(form, "two.mp3").Cells(1).Value = False
+
+        Answering(Sub() form.M3uToolStripMenuItem.PerformClick(), Path.Combine(folder, "list.m3u"))
+        Assert.Equal({"one.mp3"}, File.ReadAllLines(Path.Combine(folder, "list.m3u")))
+    End Sub
+
+    <Fact>
+    Sub OrganizeMovesEachFileIntoTheFolderOfItsInitial()
+        Dim folder = NewFolder("apple.txt", "a", "avocado.txt", "a", "banana.txt", "b")
+        Dim form = ListFolder(folder)
+
+        Assert.Equal({"3 files organized in folder"}, Answering(Sub() form.OrganizeFilesInAlfabeticFoldersToolStripMenuItem.PerformClick()))
+        Assert.Equal({"apple.txt", "avocado.txt"}, Names(Path.Combine(folder, "a")))
+        Assert.Equal({"banana.txt"}, Names(Path.Combine(folder, "b")))
+    End Sub
+
+    <Fact>
+    Sub MakeFoldersNumbersEachNameAndReportsAFolderThatCannotBeMade()
+        Dim folder = NewFolder()
+        ListFolder(folder).CreateFoldersFromTextListToolStripMenuItem.PerformClick()
+        Dim make = Forms().frmMakeNFoldervb
+        make.nUpDown.Value = 3
+        make.txtString.Text = "dir_%i%"
+        make.bCreate.PerformClick()
+        Assert.Equal({"dir_1", "dir_2", "dir_3"}, Names(folder))
+
+        make.bCreate.PerformClick()
+        Dim report = Forms().frmSendErr
+        Assert.True(report.Visible)
+        Assert.StartsWith("System.IO.IOException", report.txtErr.Text)
+        report.Close()
+        make.Close()
+    End Sub
+
+    <Fact>
+    Sub SettingsSaveTheExportColumnsAndFilters()
+        MainWindow().ToolStripButton4.PerformClick()
+        Dim settingsForm = Forms().frmSettings
+        Assert.Equal(Settings().filterExtension, settingsForm.txtExtension.Text)
+        Dim before = Settings().filterExtension
+        settingsForm.cb4.Checked = False
+        settingsForm.txtExtension.Text = "*.doc"
+        settingsForm.Button1.PerformClick()
+        Try
+            Assert.False(Settings().exportExtension)
+            Assert.Equal("*.doc", Settings().filterExtension)
+        Finally
+            Settings().exportExtension = True
+            Settings().filterExtension = before
+            Settings().Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ShowTreeListsTheSubfoldersAndTheirFiles()
+        Dim folder = NewFolder("top.txt", "t")
+        Directory.CreateDirectory(Path.Combine(folder, "inner"))
+        File.WriteAllText(Path.Combine(folder, "inner", "deep.txt"), "d")
+        ListFolder(folder).ShowTreeStructuretsmenu.PerformClick()
+        Dim tree = Forms().frmShowTree
+        tree.TrackBar1.Value = 1
+        tree.Button1.PerformClick()
+
+        Assert.Contains("top.txt", tree.rtfTree.Text)
+        Assert.Contains(Path.Combine(folder, "inner"), tree.rtfTree.Text)
+        Assert.Contains("deep.txt", tree.rtfTree.Text)
+        tree.Close()
+    End Sub
+
+End Class

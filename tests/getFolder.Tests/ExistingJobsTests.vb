@@ -3,10 +3,6 @@ Imports System.Xml.Linq
 ''' <summary>The rules of the jobs that the first version already had: filters, exports, file jobs.</summary>
 Public Class ExistingJobsTests
 
-    Private Function Names(folder As String) As IEnumerable(Of String)
-        Return Directory.GetFileSystemEntries(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n)
-    End Function
-
     Private Function GridNames(form As Global.getFolder.Form1) As IEnumerable(Of String)
         Return form.lbFolder.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).OrderBy(Function(n) n)
     End Function
@@ -51,7 +47,7 @@ Public Class ExistingJobsTests
     <Fact>
     Sub CopyFilesWithExtensionAndMoveImagesTakeOnlyTheirFiles()
         Dim folder = NewFolder("a.txt", "a", "b.log", "b")
-        Global.getFolder.Tests.Helpers.DrawImage(Path.Combine(folder, "p.png"), 4, 4, Imaging.ImageFormat.Png)
+        DrawImage(Path.Combine(folder, "p.png"), 4, 4, Imaging.ImageFormat.Png)
         Dim copies = NewFolder()
         Dim moved = NewFolder()
         Dim form = ListFolder(folder)

@@ -37,6 +37,11 @@ Module Helpers
         Return form
     End Function
 
+    ''' <summary>The names of the files and folders in a folder, sorted.</summary>
+    Function Names(folder As String) As IEnumerable(Of String)
+        Return Directory.GetFileSystemEntries(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n)
+    End Function
+
     Function RowNamed(form As Global.getFolder.Form1, name As String) As DataGridViewRow
         Return form.lbFolder.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = name)
     End Function

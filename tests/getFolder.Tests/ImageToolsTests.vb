@@ -21,7 +21,7 @@ Public Class ImageToolsTests
         resize.nHeight.Value = 24
 
         Assert.Equal({"3 image(s) resized"}, Answering(Sub() resize.bResize.PerformClick(), destination))
-        Assert.Equal({"a.png", "b.png", "c.jpg"}, Directory.GetFiles(destination).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n))
+        Assert.Equal({"a.png", "b.png", "c.jpg"}, Names(destination))
         For Each written In Directory.GetFiles(destination)
             Using image = Drawing.Image.FromFile(written)
                 Assert.Equal(New Size(32, 24), image.Size)

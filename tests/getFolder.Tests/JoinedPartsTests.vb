@@ -69,7 +69,7 @@ Public Class JoinedPartsTests
         Dim form = ListFolder(folder)
 
         Assert.Equal({"2 files copied"}, Answering(Sub() form.CopyAllImagesToToolStripMenuItem.PerformClick(), destination))
-        Assert.Equal({"x.png", "y.jpg"}, Directory.GetFiles(destination).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n))
+        Assert.Equal({"x.png", "y.jpg"}, Names(destination))
         Assert.True(File.Exists(Path.Combine(folder, "x.png")))
     End Sub
 

@@ -13,8 +13,7 @@ Public Class TextToolsTests
 
         Dim messages = Answering(Sub() rename.bRename.PerformClick())
         Assert.Equal({"2 file(s) renamed"}, messages)
-        Assert.Equal({"c.log", "doc_1.txt", "doc_2.txt"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n))
-        Assert.True(Directory.Exists(Path.Combine(folder, "sub")))
+        Assert.Equal({"c.log", "doc_1.txt", "doc_2.txt", "sub"}, Names(folder))
         Assert.NotNull(RowNamed(form, "doc_2.txt"))
         rename.Close()
     End Sub

@@ -13,11 +13,6 @@ Public Class frmRename
     ''' </summary>
     Public Function rinominaFile() As Integer
         Dim nFile As Integer = 0
-        If txtName.Text = "" Then
-            MsgBox("Write a new name")
-            Return 0
-        End If
-
         For r As Integer = 0 To Form1.lbFolder.Rows.Count - 1
             If Form1.lbFolder.Rows(r).Cells(1).Value = True And Form1.lbFolder.Rows(r).Cells(4).Value <> "Folder" Then
                 nFile += 1
@@ -30,9 +25,12 @@ Public Class frmRename
     End Function
 
     Private Sub bRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRename.Click
+        If txtName.Text = "" Then
+            MsgBox("Write a new name")
+            Exit Sub
+        End If
         Try
-            Dim nFile As Integer = rinominaFile()
-            If nFile > 0 Then MsgBox(nFile & " file(s) renamed")
+            MsgBox(rinominaFile() & " file(s) renamed")
         Catch ex As Exception
             MsgBox("Error")
         End Try

@@ -12,11 +12,6 @@ Public Class frmSearchReplaceInFile
     ''' </summary>
     Public Function sostituisciNeiFile() As Integer
         Dim nFile As Integer = 0
-        If txtSearch.Text = "" Then
-            MsgBox("Write a text to search")
-            Return 0
-        End If
-
         For Each singoloFile As String In Directory.GetFiles(Form1.percorsoFolder)
             Dim testo As String = File.ReadAllText(singoloFile)
             If testo.Contains(txtSearch.Text) Then
@@ -28,9 +23,12 @@ Public Class frmSearchReplaceInFile
     End Function
 
     Private Sub bReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bReplace.Click
+        If txtSearch.Text = "" Then
+            MsgBox("Write a text to search")
+            Exit Sub
+        End If
         Try
-            Dim nFile As Integer = sostituisciNeiFile()
-            If txtSearch.Text <> "" Then MsgBox(nFile & " file(s) changed")
+            MsgBox(sostituisciNeiFile() & " file(s) changed")
         Catch ex As Exception
             MsgBox("Error")
         End Try

@@ -159,9 +159,9 @@ Partial Public Class Form1
 
         Try
             ' The scan starts at Length-2, so a trailing separator is never chosen. "\" and the
-            ' system's own separator both count. "C:\Users\docs" gives "docs". Nothing is
-            ' returned when no separator follows index 0.
-            For pos = percorso.Length - 2 To 1 Step -1
+            ' system's own separator both count. "C:\Users\docs" gives "docs" and "/bin" gives
+            ' "bin". Nothing is returned when the path holds no separator.
+            For pos = percorso.Length - 2 To 0 Step -1
                 If percorso(pos) = "\" Or percorso(pos) = Path.DirectorySeparatorChar Then
                     result = percorso.Substring(pos + 1, percorso.Length - pos - 1)
                     Return result
@@ -483,7 +483,7 @@ Partial Public Class Form1
         Dim filtriElementari() As String
         ' The setting holds one pattern per line, and each line becomes a filter choice. An empty
         ' line becomes an empty entry.
-        filtriElementari = filtriCompositi.Split(New String() {vbNewLine}, StringSplitOptions.None)
+        filtriElementari = filtriCompositi.Split(New String() {vbNewLine, vbLf}, StringSplitOptions.None)
         Dim item As String
         For Each item In filtriElementari
             txtFilter.Items.Add(item)

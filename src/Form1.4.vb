@@ -198,9 +198,9 @@ Partial Public Class Form1
             If MessageBox.Show("Remove all checked files?", "Remove files", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                 Try
                     For r As Integer = 0 To lbFolder.Rows.Count - 1
-                        ' Column 1 holds the row's check box; only rows whose value is True are
-                        ' deleted.
-                        If lbFolder.Rows(r).Cells(1).Value = True Then
+                        ' Column 1 holds the row's check box; only file rows whose value is True
+                        ' are deleted.
+                        If lbFolder.Rows(r).Cells(1).Value = True And lbFolder.Rows(r).Cells(4).Value <> "Folder" Then
                             ' A length of 3 means a drive root such as "C:\", which already ends
                             ' in a backslash, so no separator is added. "C:\" & "a.txt" gives
                             ' "C:\a.txt", while "C:\Data" & "\" & "a.txt" gives "C:\Data\a.txt".
@@ -299,7 +299,7 @@ Partial Public Class Form1
 
         Dim tempMiddle As String = ""
         For cch = 0 To lbFolder.RowCount - 1
-            tempMiddle = lbFolder.Rows(cch).Cells(2).ToString
+            tempMiddle = lbFolder.Rows(cch).Cells(2).Value.ToString
             If tempMiddle.Length > spaceMiddle Then
                 spaceMiddle = tempMiddle.Count
             End If

@@ -137,9 +137,9 @@ Partial Public Class Form1
                 oldPercorso = percorsoFolder
 
                 ' SALVO IL NUOVO PERCORSO
-                If percorsoFolder(percorsoFolder.Count - 1) = "\" Then
+                If percorsoFolder(percorsoFolder.Count - 1) = "\" Or percorsoFolder(percorsoFolder.Count - 1) = Path.DirectorySeparatorChar Then
                     ' Checks the last character rather than the length, so a root path is not
-                    ' given a doubled backslash.
+                    ' given a doubled separator.
                     percorsoFolder = percorsoFolder & afterdir
                 Else
                     percorsoFolder = percorsoFolder & "\" & afterdir
@@ -275,7 +275,7 @@ Partial Public Class Form1
             ' Uses the current row under the cursor, not the ticked rows.
             where = percorsoFolder.Count
             If where > 3 Then
-                Clipboard.SetText(percorsoFolder & "\" & lbFolder.Rows(lbFolder.CurrentRow.Index).Cells(2).Value)
+                Clipboard.SetText(percorsoFolder & Path.DirectorySeparatorChar & lbFolder.Rows(lbFolder.CurrentRow.Index).Cells(2).Value)
             Else
                 Clipboard.SetText(percorsoFolder & lbFolder.Rows(lbFolder.CurrentRow.Index).Cells(2).Value)
             End If
@@ -496,7 +496,7 @@ Partial Public Class Form1
         If lbFolder.Rows.Count <> 0 Then
             where = percorsoFolder.Count
             If where > 3 Then
-                Clipboard.SetText(percorsoFolder & "\" & lbFolder.Rows(lbFolder.CurrentRow.Index).Cells(2).Value & "   " _
+                Clipboard.SetText(percorsoFolder & Path.DirectorySeparatorChar & lbFolder.Rows(lbFolder.CurrentRow.Index).Cells(2).Value & "   " _
                                   & lbFolder.Rows(lbFolder.CurrentRow.Index).Cells(3).Value)
             Else
                 Clipboard.SetText(percorsoFolder & lbFolder.Rows(lbFolder.CurrentRow.Index).Cells(2).Value & "   " _
@@ -569,11 +569,11 @@ Partial Public Class Form1
 
                     ' SPOSTO OGNI FILE DELLA CARTELLA INTERNA NELLA CARTELLA ATTUALE
                     For Each test In filez
-                        If File.Exists(totalPath & "\" & test.ToString) Then
+                        If File.Exists(totalPath & "\" & test.Name) Then
                             ' File.Move throws when the target name already exists. The outer
                             ' catch then ends the whole run without showing the count or
                             ' refreshing.
-                            File.Move(totalPath & "\" & test.ToString, percorsoFolder & "\" & test.ToString)
+                            File.Move(totalPath & "\" & test.Name, percorsoFolder & "\" & test.Name)
                             conta += 1
 
                         End If
@@ -631,8 +631,8 @@ Partial Public Class Form1
                 ' Each delete has its own Try, so a file in use is skipped and the rest are still
                 ' removed. Only successful deletes are counted.
                 Try
-                    If File.Exists(temp & "\" & tempFile.ToString) Then
-                        File.Delete(temp & "\" & tempFile.ToString)
+                    If File.Exists(temp & "\" & tempFile.Name) Then
+                        File.Delete(temp & "\" & tempFile.Name)
                         conta += 1
                     End If
                 Catch ex As Exception

@@ -29,11 +29,11 @@ Public Class frmExportToCSV
                 If cb1.Checked Then tempStr = Form1.lbFolder.Rows(i).Cells(0).Value & sChar
                 If cb2.Checked Then
                     If cbPath.Checked = True Then
-                        ' Avoids a doubled backslash when the folder path already ends with one.
-                        If Form1.percorsoFolder.EndsWith("\") Then
+                        ' Avoids a doubled separator when the folder path already ends with one.
+                        If Form1.percorsoFolder.EndsWith(IO.Path.DirectorySeparatorChar) Then
                             pathStr = Form1.percorsoFolder & Form1.lbFolder.Rows(i).Cells(2).Value & sChar
                         Else
-                            pathStr = Form1.percorsoFolder & "\" & Form1.lbFolder.Rows(i).Cells(2).Value & sChar
+                            pathStr = Form1.percorsoFolder & IO.Path.DirectorySeparatorChar & Form1.lbFolder.Rows(i).Cells(2).Value & sChar
                         End If
                     Else
                         pathStr = Form1.lbFolder.Rows(i).Cells(2).Value & sChar

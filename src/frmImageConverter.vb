@@ -24,7 +24,10 @@ Public Class frmImageConverter
             For Each singoloFile As String In Directory.GetFiles(Form1.percorsoFolder, estensione)
                 Using originale As Image = Image.FromFile(singoloFile)
                     If Not originale.RawFormat.Equals(formato) Then
-                        originale.Save(Path.ChangeExtension(singoloFile, cbFormat.Text), formato)
+                        ' A full-colour copy, since libgdiplus cannot write a palette image as TIFF.
+                        Using copia As New Bitmap(originale)
+                            copia.Save(Path.ChangeExtension(singoloFile, cbFormat.Text), formato)
+                        End Using
                         nImmagini += 1
                     End If
                 End Using

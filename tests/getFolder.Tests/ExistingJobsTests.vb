@@ -35,13 +35,14 @@ Public Class ExistingJobsTests
     <Fact>
     Sub RemoveCheckedFilesDeletesOnlyTheTickedRows()
         Dim folder = NewFolder("a.txt", "a", "b.txt", "b")
+        Directory.CreateDirectory(Path.Combine(folder, "inner"))
         Dim form = ListFolder(folder)
         RowNamed(form, "b.txt").Cells(1).Value = False
 
         Dim messages = Answering(Sub() form.RemoveAllFilesToolStripMenuItem.PerformClick())
         Assert.Equal({"Remove all checked files?", "1 file(s) deleted"}, messages)
-        Assert.Equal({"b.txt"}, Names(folder))
-        Assert.Equal({"b.txt"}, GridNames(form))
+        Assert.Equal({"b.txt", "inner"}, Names(folder))
+        Assert.Equal({"b.txt", "inner"}, GridNames(form))
     End Sub
 
     <Fact>
@@ -96,11 +97,66 @@ Public Class ExistingJobsTests
         csv.cb2.Checked = True
         csv.cb3.Checked = True
         csv.cb7.Checked = True
+        csv.cbPath.Checked = True
         Dim target = NewFolder()
 
         Answering(Sub() csv.Button2.PerformClick(), Path.Combine(target, "list"))
-        Assert.Equal("a.txt;3 Kb;" & CInt(File.GetAttributes(Path.Combine(folder, "a.txt"))), File.ReadAllLines(Directory.GetFiles(target).Single())(0))
+        Assert.Equal(folder & "/a.txt;3 Kb;" & CInt(File.GetAttributes(Path.Combine(folder, "a.txt"))), File.ReadAllLines(Directory.GetFiles(target).Single())(0))
         csv.Close()
+    End Sub
+
+    <Fact>
+    Sub SimpleTxtPadsEachNameToTheLongestSoTheSizesLineUp()
+        Dim longName = New String("n"c, 60) & ".txt"
+        Dim form = ListFolder(NewFolder(longName, "l", "b.txt", "b"))
+        Dim target = NewFolder()
+
+        Answering(Sub() form.SimpleTxtFileToolStripMenuItem.PerformClick(), Path.Combine(target, "list"))
+        Dim lines = File.ReadAllLines(Directory.GetFiles(target).Single())
+        Assert.Contains(longName & "    0 Kb", lines.Single(Function(l) l.Contains(longName)))
+        Assert.Equal(lines(0).IndexOf(" Kb"), lines(1).IndexOf(" Kb"))
+    End Sub
+
+    <Fact>
+    Sub CopyStringFullPathJoinsTheFolderAndTheNameWithTheSeparator()
+        Dim folder = NewFolder("a.txt", "a")
+        Dim form = ListFolder(folder)
+        form.lbFolder.CurrentCell = RowNamed(form, "a.txt").Cells(2)
+
+        form.FullPathToolStripMenuItem.PerformClick()
+        Assert.Equal(folder & "/a.txt", Clipboard.GetText())
+        form.FullPathAndSizeToolStripMenuItem.PerformClick()
+        Assert.Equal(folder & "/a.txt   0 Kb", Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Sub ExtractFilesMovesTheFilesOfTheTickedSubfoldersUp()
+        Dim folder = NewFolder("top.txt", "t")
+        For Each inner In {"one", "two", "three"}
+            Directory.CreateDirectory(Path.Combine(folder, inner))
+            File.WriteAllText(Path.Combine(folder, inner, inner & ".txt"), inner)
+        Next
+        Dim form = ListFolder(folder)
+        RowNamed(form, "three").Cells(1).Value = False
+
+        Assert.Equal({"2 files moved"}, Answering(Sub() form.ExtractFilesInSelectedSubfolderIntoTheRootToolStripMenuItem.PerformClick()))
+        Assert.Equal({"one", "one.txt", "three", "top.txt", "two", "two.txt"}, Names(folder))
+        Assert.Equal({"three.txt"}, Names(Path.Combine(folder, "three")))
+        Assert.NotNull(RowNamed(form, "one.txt"))
+    End Sub
+
+    <Fact>
+    Sub CleanTempRemovesTheFilesOfTheTempFolder()
+        ' tests/run points TMPDIR at a scratch folder: never the machine's own temp folder.
+        Dim temp = Path.GetTempPath()
+        Assert.Contains("getFolderTests.", temp)
+        For Each name In {"x.tmp", "y.tmp", "z.log"}
+            File.WriteAllText(Path.Combine(temp, name), name)
+        Next
+
+        Dim messages = Answering(Sub() MainWindow().CleanTEMPFolderToolStripMenuItem.PerformClick())
+        Assert.Equal("3 files removed", messages.Last())
+        Assert.Empty(Directory.GetFiles(temp))
     End Sub
 
     <Fact>
@@ -143,16 +199,28 @@ Public Class ExistingJobsTests
 
     <Fact>
     Sub SettingsSaveTheExportColumnsAndFilters()
+        ' A first start, with no saved settings, reads the default filters and saves them on exit.
+        For Each saved In Directory.GetFiles(Environment.GetEnvironmentVariable("XDG_DATA_HOME"), "user.config", SearchOption.AllDirectories)
+            File.Delete(saved)
+        Next
+        Dim firstStart As New Global.getFolder.My.MySettings()
+        Dim defaults = firstStart.filterExtension
+        firstStart.Save()
+        Assert.Equal(defaults, New Global.getFolder.My.MySettings().filterExtension)
+
         MainWindow().ToolStripButton4.PerformClick()
         Dim settingsForm = Forms().frmSettings
         Assert.Equal(Settings().filterExtension, settingsForm.txtExtension.Text)
         Dim before = Settings().filterExtension
         settingsForm.cb4.Checked = False
-        settingsForm.txtExtension.Text = "*.doc"
+        settingsForm.txtExtension.Text = "*.doc" & vbLf & "*.log"
         settingsForm.Button1.PerformClick()
         Try
             Assert.False(Settings().exportExtension)
-            Assert.Equal("*.doc", Settings().filterExtension)
+            Using form As New Global.getFolder.Form1()
+                form.Show()
+                Assert.Equal({"*.doc", "*.log"}, form.txtFilter.Items.Cast(Of String)())
+            End Using
         Finally
             Settings().exportExtension = True
             Settings().filterExtension = before

@@ -34,21 +34,29 @@ Public Class ImageToolsTests
     End Sub
 
     <Fact>
-    Sub ConvertSavesABitmapBesideEachImageAndTheGridListsIt()
+    Sub ConvertSavesACopyInTheChosenFormatBesideEachImageAndTheGridListsIt()
         Dim folder = ImageFolder()
         DrawImage(Path.Combine(folder, "d.bmp"), 40, 30, ImageFormat.Bmp)
+        ' A GIF holds a palette, which libgdiplus cannot write as TIFF.
+        Dim gifFolder = NewFolder()
+        DrawImage(Path.Combine(gifFolder, "a.png"), 40, 30, ImageFormat.Png)
+        DrawImage(Path.Combine(gifFolder, "b.gif"), 40, 30, ImageFormat.Gif)
+        DrawImage(Path.Combine(gifFolder, "c.jpg"), 40, 30, ImageFormat.Jpeg)
         Dim form = ListFolder(folder)
         form.ConvertImageToFormatToolStripMenuItem.PerformClick()
         Dim convert = Forms().frmImageConverter
-        convert.cbFormat.Text = "bmp"
 
-        Assert.Equal({"3 image(s) converted"}, Answering(Sub() convert.bConvert.PerformClick()))
-        For Each name In {"a", "b", "c"}
-            Using image = Drawing.Image.FromFile(Path.Combine(folder, name & ".bmp"))
-                Assert.Equal(ImageFormat.Bmp, image.RawFormat)
-                Assert.Equal(New Size(40, 30), image.Size)
-            End Using
-            Assert.NotNull(RowNamed(form, name & ".bmp"))
+        For Each target In {Tuple.Create(folder, "bmp", ImageFormat.Bmp), Tuple.Create(gifFolder, "tiff", ImageFormat.Tiff)}
+            ListFolder(target.Item1)
+            convert.cbFormat.Text = target.Item2
+            Assert.Equal({"3 image(s) converted"}, Answering(Sub() convert.bConvert.PerformClick()))
+            For Each name In {"a", "b", "c"}
+                Using image = Drawing.Image.FromFile(Path.Combine(target.Item1, name & "." & target.Item2))
+                    Assert.Equal(target.Item3, image.RawFormat)
+                    Assert.Equal(New Size(40, 30), image.Size)
+                End Using
+                Assert.NotNull(RowNamed(form, name & "." & target.Item2))
+            Next
         Next
         convert.Close()
     End Sub

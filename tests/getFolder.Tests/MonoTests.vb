@@ -47,6 +47,10 @@ Public Class MonoTests
             Raise(form, "lGoToParent_LinkClicked", form.lGoToParent, Nothing)
         Next
         Assert.Equal("/", form.percorsoFolder)
+        Dim top = RowNamed(form, folder.Split("/"c)(1))
+        top.Selected = True
+        Raise(form, "lbFolder_CellDoubleClick", form.lbFolder, New DataGridViewCellEventArgs(2, top.Index))
+        Assert.NotNull(RowNamed(form, folder.Split("/"c)(2)))
     End Sub
 
 End Class

@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class FileObject
     Private path As String = ""
-    Private size As Integer = 0
+    Private size As Long = 0
     Private name As String = ""
     Private extension As String = ""
     Private icon As Drawing.Bitmap

@@ -21,7 +21,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Function filtraEstensioni(estensione As String)
 
-        ' Any exception stops the listing silently, and the rows added before it stay in the grid.
+        ' Any exception stops the listing with its message shown, and the rows added before it stay
+        ' in the grid.
         Try
 
             Dim fi As FileInfo()
@@ -71,6 +72,7 @@ Partial Public Class Form1
             Next
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         Return Nothing

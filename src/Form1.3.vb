@@ -188,13 +188,14 @@ Partial Public Class Form1
 
             For Each strItem In listaFile
                 ' File.Copy does not overwrite here. A name already in the destination raises an error,
-                ' and the Catch returns Nothing. Files copied before the error stay copied.
+                ' which goes on to the caller. Files copied before the error stay copied.
                 System.IO.File.Copy(strItem, folder + "\" + Path.GetFileName(strItem))
                 item += 1
             Next
 
             Return item
         Catch ex As Exception
+            Throw
         End Try
 
         Return Nothing
@@ -211,14 +212,15 @@ Partial Public Class Form1
             listaFile = Directory.GetFiles(percorsoOrigine, estensione)
             item = 0
             For Each strItem In listaFile
-                ' A move stops at the first failure, and the earlier moves stand. estensione is a
-                ' search pattern such as "*.jpg".
+                ' A move stops at the first failure, which goes on to the caller, and the earlier
+                ' moves stand. estensione is a search pattern such as "*.jpg".
                 System.IO.File.Move(strItem, percorsoDestinazione & "\" & Path.GetFileName(strItem))
                 item += 1
             Next
 
             Return item
         Catch ex As Exception
+            Throw
         End Try
 
         Return Nothing
@@ -566,9 +568,9 @@ Partial Public Class Form1
         Dim startFolder As String = "<folder path=" & Chr(34) & percorsoFolder & Chr(34) & ">"
         Dim endFolder As String = "</folder>"
         If sfDialog.ShowDialog() = DialogResult.OK Then
-            ' ".xml" is always appended to the chosen name. File number 1 must not be in use by
+            ' ".xml" is appended when the chosen name lacks it. File number 1 must not be in use by
             ' another FileOpen while this runs.
-            FileOpen(1, sfDialog.FileName & ".xml", OpenMode.Output)
+            FileOpen(1, Utils.nomeConEstensione(sfDialog.FileName, ".xml"), OpenMode.Output)
             PrintLine(1, header)
             PrintLine(1, startFolder)
             For i As Integer = 0 To lbFolder.Rows.Count - 1

@@ -29,8 +29,8 @@ Partial Public Class Form1
         If sfDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' File number 1 is shared by every export in this form, so it must be closed before
             ' another export opens it. OpenMode.Output replaces any existing file, and ".html" is
-            ' always appended to the chosen name.
-            FileOpen(1, sfDialog.FileName & ".html", OpenMode.Output)
+            ' appended when the chosen name lacks it.
+            FileOpen(1, Utils.nomeConEstensione(sfDialog.FileName, ".html"), OpenMode.Output)
             PrintLine(1, striHead)
             PrintLine(1, tabHtmlOpen)
 
@@ -87,7 +87,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Reloads the grid with the files that match each ";"-separated pattern in the filter box. Any
-    ''' exception is caught and nothing is reported.
+    ''' exception is caught and its message shown.
     ''' </summary>
     Private Sub bApplyFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bApplyFilter.Click
         Try
@@ -128,6 +128,7 @@ Partial Public Class Form1
                 Next i
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -155,6 +156,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub RemoveAllFilesWithExtensionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveAllFilesWithExtensionToolStripMenuItem.Click
         If MessageBox.Show("Remove all files?", "Remove all", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+            Dim nFile As Integer = 0
             Try
                 Dim tempFilter As String = ""
                 If cbFilter.Checked Then
@@ -171,17 +173,18 @@ Partial Public Class Form1
                 Dim arFile() As System.IO.FileInfo = fileComp.GetFiles(tempFilter)
                 Dim fi As FileInfo
                 Dim fileSelezionati As String = ""
-                Dim nFile As Integer = 0
                 For Each fi In arFile
                     ' File.Delete removes the file without using the recycle bin. If an exception
-                    ' occurs, the loop stops, files already deleted stay deleted, and no count is
-                    ' shown.
+                    ' occurs, the loop stops, files already deleted stay deleted, and the count,
+                    ' the error and the reloaded grid are shown.
                     System.IO.File.Delete(fi.FullName)
                     nFile = nFile + 1
                 Next
                 MsgBox(nFile & " file(s) deleted")
                 ottieniStruttura()
             Catch ex As Exception
+                MsgBox(nFile & " file(s) deleted" & vbNewLine & ex.Message)
+                ottieniStruttura()
             End Try
         End If
     End Sub
@@ -215,6 +218,8 @@ Partial Public Class Form1
                     MsgBox(nDel & " file(s) deleted")
                     ottieniStruttura()
                 Catch ex As Exception
+                    MsgBox(nDel & " file(s) deleted" & vbNewLine & ex.Message)
+                    ottieniStruttura()
                 End Try
             End If
         End If
@@ -291,8 +296,8 @@ Partial Public Class Form1
         Dim tempFile As String = ""
 
         For i = 0 To lbFolder.Rows.Count - 1
-            tempFile = lbFolder.Rows(i).Cells(0).ToString
-            If tempFile.Count > spaceBegin.ToString.Count Then
+            tempFile = lbFolder.Rows(i).Cells(0).Value.ToString
+            If tempFile.Count > spaceBegin Then
                 spaceBegin = tempFile.Count
             End If
         Next i
@@ -313,18 +318,18 @@ Partial Public Class Form1
 
         sfDialog.Filter = "File txt (*.txt)|*txt"
         If sfDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' ".txt" is always appended to the chosen name, and an existing file with that name is
-            ' overwritten.
-            FileOpen(1, sfDialog.FileName & ".txt", OpenMode.Output)
+            ' ".txt" is appended when the chosen name lacks it, and an existing file with that name
+            ' is overwritten.
+            FileOpen(1, Utils.nomeConEstensione(sfDialog.FileName, ".txt"), OpenMode.Output)
 
             For cch = 0 To lbFolder.Rows.Count - 1
                 rigaMiddle = ""
                 rigaBegin = ""
                 'creo le spaziature
-                If lbFolder.Rows(cch).Cells(0).ToString.Count < spaceBegin Then
+                If lbFolder.Rows(cch).Cells(0).Value.ToString.Count < spaceBegin Then
                     ' Left-pads column 0 to spaceBegin characters. A 3-character value with
                     ' spaceBegin 5 gets 2 spaces.
-                    For spaceCrClrBg As Integer = 0 To spaceBegin - lbFolder.Rows(cch).Cells(0).ToString.Count - 1
+                    For spaceCrClrBg As Integer = 0 To spaceBegin - lbFolder.Rows(cch).Cells(0).Value.ToString.Count - 1
                         rigaBegin = rigaBegin + " "
                     Next spaceCrClrBg
                 Else
@@ -362,7 +367,7 @@ Partial Public Class Form1
 
             sfDialog.Filter = "File txt (*.txt)|*txt"
             If sfDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                FileOpen(1, sfDialog.FileName & ".txt", OpenMode.Output)
+                FileOpen(1, Utils.nomeConEstensione(sfDialog.FileName, ".txt"), OpenMode.Output)
 
                 PrintLine(1, percorsoFolder)
                 PrintLine(1, rigaDaStampare2)
@@ -542,7 +547,7 @@ Partial Public Class Form1
             MsgBox(nFileCopied & " files copied")
         Catch ex As Exception
             ' Shows the exception text instead of stopping the program.
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
         ' Runs outside the Try, so the grid is reloaded even after a failed copy and shows
         ' whatever was copied.
@@ -567,7 +572,7 @@ Partial Public Class Form1
 
             MsgBox(nFileMoved & " files moved")
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
         ' Reloads even after a failure, so files already moved disappear from the grid.
         ottieniStruttura()
@@ -587,7 +592,7 @@ Partial Public Class Form1
 
                 MsgBox(nFileMoved & " files moved")
             Catch ex As Exception
-                MsgBox(ex)
+                MsgBox(ex.Message)
             End Try
             ottieniStruttura()
         End If

@@ -29,7 +29,7 @@ Partial Public Class Form1
                 MsgBox(conta & " files copied")
 
             Catch ex As Exception
-                MsgBox(ex)
+                MsgBox(ex.Message)
             End Try
             ottieniStruttura()
         End If
@@ -66,14 +66,14 @@ Partial Public Class Form1
         Dim text As String
         Dim Totaltext As String = ""
         Dim totalMarge As Integer
-        ' The extension is added by hand when writing, so the saved name always ends with an extra
-        ' ".txt" after whatever the dialog returns.
+        ' The extension is added by hand when writing, when the name that the dialog returns lacks
+        ' ".txt".
         sfDialog.Filter = "File txt (*.txt)|*txt"
 
         If sfDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             totalMarge = 0
-            ' The catch is empty. A file that fails to open or read ends the loop, but the text
+            ' A file that fails to open or read ends the loop with its error shown, and the text
             ' gathered so far is still written below.
             Try
                 For i As Integer = 0 To lbFolder.Rows.Count - 1
@@ -97,10 +97,11 @@ Partial Public Class Form1
                     End If
                 Next i
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
             ' SCRIVO IL FILE
-            FileOpen(1, sfDialog.FileName & ".txt", OpenMode.Output)
+            FileOpen(1, Utils.nomeConEstensione(sfDialog.FileName, ".txt"), OpenMode.Output)
             ' Every file is preceded by two blank lines, so the output itself starts with two
             ' empty lines.
             PrintLine(1, Totaltext)
@@ -437,6 +438,7 @@ Partial Public Class Form1
             Next
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -571,8 +573,8 @@ Partial Public Class Form1
                     For Each test In filez
                         If File.Exists(totalPath & "\" & test.Name) Then
                             ' File.Move throws when the target name already exists. The outer
-                            ' catch then ends the whole run without showing the count or
-                            ' refreshing.
+                            ' catch then ends the run, showing the count, the error and the
+                            ' reloaded grid.
                             File.Move(totalPath & "\" & test.Name, percorsoFolder & "\" & test.Name)
                             conta += 1
 
@@ -586,6 +588,8 @@ Partial Public Class Form1
             ottieniStruttura()
 
         Catch ex As Exception
+            MsgBox(conta & " files moved" & vbNewLine & ex.Message)
+            ottieniStruttura()
         End Try
 
     End Sub

@@ -27,9 +27,9 @@ Partial Public Class Form1
         For Each file In files
             ' Element 0 is the date part, the text before the first space.
             data = file.CreationTime.ToString.Split(" "c)
-            ' The comparison is between strings, not dates, so the typed text must follow the same
-            ' date format that CreationTime.ToString gives in the current culture.
-            If data(0).ToString > datainserita Then
+            ' The dates are compared by value, both read in the current culture's date format. Text
+            ' that is no date, as from Cancel, shows every file.
+            If Not IsDate(datainserita) OrElse CDate(data(0)) > CDate(datainserita) Then
                 num = num + 1
                 ' Size in KB rounded by Math.Round, which rounds halves to even: 1536 bytes gives
                 ' 1.5 and shows 2Kb, 2560 bytes gives 2.5 and shows 2Kb.

@@ -15,8 +15,10 @@ Public Class PathObject
     Public Function getPath()
 
         If IsNothing(path) = False Then
-            ' Doubled backslashes collapse to one. A path that was never set returns Nothing.
+            ' Doubled backslashes collapse to one, except the two that begin a network share path. A
+            ' path that was never set returns Nothing.
             Dim s = path.Replace("\\", "\")
+            If path.StartsWith("\\") Then s = "\" & s
             Return s
         End If
 

@@ -21,6 +21,7 @@ Public Class Utils
         Dim result As Int32
         Select Case formatOfConversion
             Case "Kb"
+                result = kbytes
             Case "Mb"
                 result = Math.Round((kbytes / 1024))
             Case "Gb"
@@ -32,6 +33,25 @@ Public Class Utils
         ' Any doubled backslash from the join collapses to one, so "D:\" and "backup" give
         ' "D:\\backup" and then "D:\backup".
         Return String.Join("\", New String() {drive.ToString(), path.ToString()}).Replace("\\", "\")
+    End Function
+    ''' <summary>
+    ''' The name chosen in a save dialog, with the extension (such as ".txt") added only when the
+    ''' name does not already end with it.
+    ''' </summary>
+    Public Shared Function nomeConEstensione(ByVal nome As String, ByVal estensione As String) As String
+        If nome.EndsWith(estensione, StringComparison.OrdinalIgnoreCase) Then Return nome
+        Return nome & estensione
+    End Function
+    ''' <summary>
+    ''' One CSV field: a value that holds the separator or a quote is put in quotes, with its own
+    ''' quotes doubled, so it stays one column.
+    ''' </summary>
+    Public Shared Function campoCsv(ByVal valore As Object, ByVal separatore As String) As String
+        Dim testo As String = valore & ""
+        If (separatore <> "" AndAlso testo.Contains(separatore)) Or testo.Contains("""") Then
+            Return """" & testo.Replace("""", """""") & """"
+        End If
+        Return testo
     End Function
     ''' <summary>
     ''' it performs various processes on files that are matching a regular expression
@@ -88,7 +108,7 @@ Public Class Utils
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         End Try
-        Return 0
+        Return -1
     End Function
     ''' <summary>
     ''' verifica l'estensione di un file

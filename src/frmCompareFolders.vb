@@ -141,7 +141,7 @@ Public Class frmCompareFolders
 
     ''' <summary>
     ''' This lists only the top-level files of folderPath. It returns an empty list when the folder
-    ''' does not exist or listing throws.
+    ''' does not exist, and the files read so far, after showing the error, when listing throws.
     ''' </summary>
     Function GetFilesInFolder(folderPath, checkSubFolders)
 
@@ -159,7 +159,7 @@ Public Class frmCompareFolders
                 Console.WriteLine("Invalid file path")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Return result
 
@@ -185,12 +185,12 @@ Public Class frmCompareFolders
     Private Sub btnSendRightToLeft_Click(sender As Object, e As EventArgs) Handles btnSendRightToLeft.Click
         If Me.dgRightFolder.SelectedRows.Count > 0 Then
             Try
-                ' The paths come from the text boxes, not from the folder fields. File.Copy
-                ' without overwrite throws if the target exists. That error is only written to the
-                ' console, and the grids are refreshed anyway.
-                IO.File.Copy(Me.utils.joinDriveAndPath(Me.txtRightFolderPath.Text, Me.dgRightFolder.SelectedRows(0).Cells(0).Value), Me.utils.joinDriveAndPath(Me.txtLeftFolderPath.Text, Me.dgRightFolder.SelectedRows(0).Cells(0).Value))
+                ' The paths come from the text boxes, not from the folder fields. The copy replaces
+                ' a file of that name in the target, so a differing file is synced. An error is
+                ' shown, and the grids are refreshed anyway.
+                IO.File.Copy(Me.utils.joinDriveAndPath(Me.txtRightFolderPath.Text, Me.dgRightFolder.SelectedRows(0).Cells(0).Value), Me.utils.joinDriveAndPath(Me.txtLeftFolderPath.Text, Me.dgRightFolder.SelectedRows(0).Cells(0).Value), True)
             Catch ex As Exception
-                Console.WriteLine(ex.ToString)
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -209,9 +209,9 @@ Public Class frmCompareFolders
             Try
 
                 ' Same rules as the right-to-left copy, in the other direction.
-                IO.File.Copy(Me.utils.joinDriveAndPath(Me.txtLeftFolderPath.Text, Me.dgLeftFolder.SelectedRows(0).Cells(0).Value), Me.utils.joinDriveAndPath(Me.txtRightFolderPath.Text, Me.dgLeftFolder.SelectedRows(0).Cells(0).Value))
+                IO.File.Copy(Me.utils.joinDriveAndPath(Me.txtLeftFolderPath.Text, Me.dgLeftFolder.SelectedRows(0).Cells(0).Value), Me.utils.joinDriveAndPath(Me.txtRightFolderPath.Text, Me.dgLeftFolder.SelectedRows(0).Cells(0).Value), True)
             Catch ex As Exception
-                Console.WriteLine(ex.ToString)
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -247,7 +247,7 @@ Public Class frmCompareFolders
                 FileOpen(1, csvFileName, OpenMode.Output)
                 ' The header puts each folder path above its group of three columns. For example,
                 ' "C:\A,,,C:\B,," gives six fields.
-                Dim rr As String = leftPath & ",,," & rightPath & ",," & vbNewLine
+                Dim rr As String = Utils.campoCsv(leftPath, ",") & ",,," & Utils.campoCsv(rightPath, ",") & ",," & vbNewLine
                 rr = rr & "Name,Size,Version,Name,Size,Version" & vbNewLine
                 Dim row As String = ""
                 Try
@@ -271,8 +271,9 @@ Public Class frmCompareFolders
                         Else
                             rightVersion = Me.dgRightFolder.Rows(r).Cells(2).Value.ToString
                         End If
-                        Dim leftText = Me.dgLeftFolder.Rows(r).Cells(0).Value.ToString + "," + Me.dgLeftFolder.Rows(r).Cells(1).Value.ToString + "," + leftVersion
-                        Dim rightText = Me.dgRightFolder.Rows(r).Cells(0).Value.ToString + "," + Me.dgRightFolder.Rows(r).Cells(1).Value.ToString + "," + rightVersion
+                        ' A name or version that holds a comma is written in quotes.
+                        Dim leftText = Utils.campoCsv(Me.dgLeftFolder.Rows(r).Cells(0).Value.ToString, ",") + "," + Me.dgLeftFolder.Rows(r).Cells(1).Value.ToString + "," + Utils.campoCsv(leftVersion, ",")
+                        Dim rightText = Utils.campoCsv(Me.dgRightFolder.Rows(r).Cells(0).Value.ToString, ",") + "," + Me.dgRightFolder.Rows(r).Cells(1).Value.ToString + "," + Utils.campoCsv(rightVersion, ",")
                         Dim columns = leftText + "," + rightText + vbNewLine
                         row += columns
                     Next

@@ -7,7 +7,7 @@ Public Class frmDiskInfo
     Private Declare Function GetDiskFreeSpaceEx Lib "kernel32" Alias "GetDiskFreeSpaceExA" (ByVal lpDirectoryName As String, _
                                                ByRef lpFreeBytesAvailableToCaller As Long, _
                                                ByRef lpTotalNumberOfBytes As Long, _
-                                               ByRef lpTotalNumberOfFreeBytes As Long) As Long
+                                               ByRef lpTotalNumberOfFreeBytes As Long) As Integer
 
 
     Public Function GetFreeSpace(ByVal Drive As String) As Long
@@ -130,8 +130,8 @@ Public Class frmDiskInfo
         sDialog1.Filter = "File html (*.html)|*html"
 
         If sDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' ".html" is always appended to the chosen name.
-            FileOpen(1, sDialog1.FileName & ".html", OpenMode.Output)
+            ' ".html" is appended when the chosen name lacks it.
+            FileOpen(1, Utils.nomeConEstensione(sDialog1.FileName, ".html"), OpenMode.Output)
             PrintLine(1, body)
             PrintLine(1, tableTYPE)
             PrintLine(1, tableDefine)
@@ -153,8 +153,8 @@ Public Class frmDiskInfo
                 PrintLine(1, rowEnd)
             Next
 
-            PrintLine(1, note)
             PrintLine(1, tableEND)
+            PrintLine(1, note)
             PrintLine(1, endBody)
 
             FileClose(1)

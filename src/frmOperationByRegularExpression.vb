@@ -20,19 +20,19 @@ Public Class frmOperationByRegularExpression
             ' destination folder.
             If cbOperations.SelectedItem = Utils.OperationOnRegularExpression.delete.ToString() Then
                 Try
-                    ' The form closes only on success; if the call throws, the message goes to the
-                    ' console and the form stays open for another try.
+                    ' The form closes only on success; if the call throws, the message is shown and
+                    ' the form stays open for another try.
                     MsgBox(utils.operateOnFileByRegularExpression(Form1.percorsoFolder, txtPattern.Text, "", Utils.OperationOnRegularExpression.delete, False) & " files done")
                     Me.Close()
                 Catch ex As Exception
-                    Console.WriteLine(ex.Message)
+                    MsgBox(ex.Message)
                 End Try
             ElseIf txtDestionationFolder.Text <> "" Then
                 Try
                     MsgBox(utils.operateOnFileByRegularExpression(Form1.percorsoFolder, txtPattern.Text, txtDestionationFolder.Text, Utils.OperationOnRegularExpression.move, False) & " files done")
                     Me.Close()
                 Catch ex As Exception
-                    Console.WriteLine(ex.Message)
+                    MsgBox(ex.Message)
                 End Try
             Else
                 MsgBox("No destination folder")

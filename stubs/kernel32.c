@@ -2,13 +2,13 @@
  * Stand-in for the one kernel32 function that getFolder calls (frmDiskInfo.vb):
  * GetDiskFreeSpaceExA, built into libkernel32.so so that Mono finds it beside getFolder.exe
  * on Linux. It reads the sizes of the file system that holds the path with statvfs.
- * Returns non-zero on success and 0 for a path it cannot read.
+ * Returns a BOOL, as the real one does: non-zero on success and 0 for a path it cannot read.
  */
 #include <stdint.h>
 #include <sys/statvfs.h>
 
-int64_t GetDiskFreeSpaceExA(const char *directory, int64_t *freeBytesAvailableToCaller,
-                            int64_t *totalNumberOfBytes, int64_t *totalNumberOfFreeBytes)
+int GetDiskFreeSpaceExA(const char *directory, int64_t *freeBytesAvailableToCaller,
+                        int64_t *totalNumberOfBytes, int64_t *totalNumberOfFreeBytes)
 {
     struct statvfs fs;
 

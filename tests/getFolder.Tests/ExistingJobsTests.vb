@@ -46,6 +46,35 @@ Public Class ExistingJobsTests
     End Sub
 
     <Fact>
+    Sub DeletesThatMeetAFileThatCannotGoSayWhichAndReloadTheGrid()
+        Dim folder = NewFolder("a.txt", "a", "locked.txt", "l", "c.txt", "c")
+        Dim locked = Path.Combine(folder, "locked.txt")
+        Process.Start("chattr", "+i " & locked).WaitForExit()
+        Try
+            Dim form = ListFolder(folder)
+            Assert.Contains("locked.txt", Answering(Sub() form.RemoveAllFilesToolStripMenuItem.PerformClick()).Last())
+            Assert.Equal(Names(folder), GridNames(form))
+
+            File.WriteAllText(Path.Combine(folder, "d.txt"), "d")
+            ListFolder(folder)
+            Assert.Contains("locked.txt", Answering(Sub() form.RemoveAllFilesWithExtensionToolStripMenuItem.PerformClick()).Last())
+            Assert.Equal(Names(folder), GridNames(form))
+        Finally
+            Process.Start("chattr", "-i " & locked).WaitForExit()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub FilterOnCreationTimeComparesTheDatesByValue()
+        Dim folder = NewFolder("old.txt", "o", "new.txt", "n")
+        File.SetLastWriteTime(Path.Combine(folder, "old.txt"), New Date(2009, 11, 20))
+        Dim form = ListFolder(folder)
+
+        Answering(Sub() form.FilterFilesOncreationTimeToolStripMenuItem.PerformClick(), New Date(2010, 6, 1).ToString("d"))
+        Assert.Equal({"new.txt"}, GridNames(form))
+    End Sub
+
+    <Fact>
     Sub CopyFilesWithExtensionAndMoveImagesTakeOnlyTheirFiles()
         Dim folder = NewFolder("a.txt", "a", "b.log", "b")
         DrawImage(Path.Combine(folder, "p.png"), 4, 4, Imaging.ImageFormat.Png)
@@ -61,6 +90,10 @@ Public Class ExistingJobsTests
         Assert.Equal({"1 files moved"}, Answering(Sub() form.MoveAllImagesToToolStripMenuItem.PerformClick(), moved))
         Assert.Equal({"p.png"}, Names(moved))
         Assert.Equal({"a.txt", "b.log"}, Names(folder))
+
+        DrawImage(Path.Combine(folder, "p.png"), 4, 4, Imaging.ImageFormat.Png)
+        Assert.Contains("p.png", Answering(Sub() form.MoveAllImagesToToolStripMenuItem.PerformClick(), moved).Single())
+        Assert.True(File.Exists(Path.Combine(folder, "p.png")))
     End Sub
 
     <Fact>
@@ -68,8 +101,8 @@ Public Class ExistingJobsTests
         Dim folder = NewFolder("a.txt", New String("x"c, 3000), "b.txt", "b")
         Dim form = ListFolder(folder)
         Dim xmlTarget = NewFolder()
-        Answering(Sub() form.XMLFileToolStripMenuItem.PerformClick(), Path.Combine(xmlTarget, "list"))
-        Dim xml = XDocument.Load(Directory.GetFiles(xmlTarget).Single())
+        Answering(Sub() form.XMLFileToolStripMenuItem.PerformClick(), Path.Combine(xmlTarget, "list.xml"))
+        Dim xml = XDocument.Load(Path.Combine(xmlTarget, "list.xml"))
         Assert.Equal(folder, xml.Root.Attribute("path").Value)
         Assert.Equal({"a.txt", "b.txt"}, xml.Root.Elements("file").Select(Function(f) f.Element("name").Value).OrderBy(Function(n) n))
 
@@ -78,8 +111,8 @@ Public Class ExistingJobsTests
         Settings().exportSize = False
         Try
             Dim htmlTarget = NewFolder()
-            Answering(Sub() form.HTMLFileToolStripMenuItem.PerformClick(), Path.Combine(htmlTarget, "list"))
-            Dim html = File.ReadAllText(Directory.GetFiles(htmlTarget).Single())
+            Answering(Sub() form.HTMLFileToolStripMenuItem.PerformClick(), Path.Combine(htmlTarget, "list.html"))
+            Dim html = File.ReadAllText(Path.Combine(htmlTarget, "list.html"))
             Assert.Contains("<td>a.txt</td>", html)
             Assert.Contains("<td>.txt</td>", html)
             Assert.DoesNotContain("<td>3 Kb</td>", html)
@@ -90,7 +123,7 @@ Public Class ExistingJobsTests
 
     <Fact>
     Sub CsvExportWritesTheTickedColumnsInOrder()
-        Dim folder = NewFolder("a.txt", New String("x"c, 3000))
+        Dim folder = NewFolder("a.txt", New String("x"c, 3000), "b;c.txt", "b")
         Dim form = ListFolder(folder)
         form.CSVFileToolStripMenuItem.PerformClick()
         Dim csv = Forms().frmExportToCSV
@@ -100,8 +133,12 @@ Public Class ExistingJobsTests
         csv.cbPath.Checked = True
         Dim target = NewFolder()
 
-        Answering(Sub() csv.Button2.PerformClick(), Path.Combine(target, "list"))
-        Assert.Equal(folder & "/a.txt;3 Kb;" & CInt(File.GetAttributes(Path.Combine(folder, "a.txt"))), File.ReadAllLines(Directory.GetFiles(target).Single())(0))
+        Answering(Sub() csv.Button2.PerformClick(), Path.Combine(target, "list.csv"))
+        Dim lines = File.ReadAllLines(Path.Combine(target, "list.csv"))
+        Dim attributes = CInt(File.GetAttributes(Path.Combine(folder, "a.txt")))
+        Assert.Contains(folder & "/a.txt;3 Kb;" & attributes, lines)
+        ' A name that holds the separator is quoted, so it stays one column.
+        Assert.Contains("""" & folder & "/b;c.txt"";0 Kb;" & attributes, lines)
         csv.Close()
     End Sub
 
@@ -111,8 +148,8 @@ Public Class ExistingJobsTests
         Dim form = ListFolder(NewFolder(longName, "l", "b.txt", "b"))
         Dim target = NewFolder()
 
-        Answering(Sub() form.SimpleTxtFileToolStripMenuItem.PerformClick(), Path.Combine(target, "list"))
-        Dim lines = File.ReadAllLines(Directory.GetFiles(target).Single())
+        Answering(Sub() form.SimpleTxtFileToolStripMenuItem.PerformClick(), Path.Combine(target, "list.txt"))
+        Dim lines = File.ReadAllLines(Path.Combine(target, "list.txt"))
         Assert.Contains(longName & "    0 Kb", lines.Single(Function(l) l.Contains(longName)))
         Assert.Equal(lines(0).IndexOf(" Kb"), lines(1).IndexOf(" Kb"))
     End Sub
@@ -143,6 +180,17 @@ Public Class ExistingJobsTests
         Assert.Equal({"one", "one.txt", "three", "top.txt", "two", "two.txt"}, Names(folder))
         Assert.Equal({"three.txt"}, Names(Path.Combine(folder, "three")))
         Assert.NotNull(RowNamed(form, "one.txt"))
+
+        ' A name that the listed folder already holds stops the move with the error, and the grid is reloaded.
+        Directory.CreateDirectory(Path.Combine(folder, "four"))
+        File.WriteAllText(Path.Combine(folder, "four", "top.txt"), "again")
+        ListFolder(folder)
+        For Each row As DataGridViewRow In form.lbFolder.Rows
+            row.Cells(1).Value = CStr(row.Cells(2).Value) = "four"
+        Next
+        Assert.Contains("top.txt", Answering(Sub() form.ExtractFilesInSelectedSubfolderIntoTheRootToolStripMenuItem.PerformClick()).Single())
+        Assert.Equal("again", File.ReadAllText(Path.Combine(folder, "four", "top.txt")))
+        Assert.Equal(Names(folder), GridNames(form))
     End Sub
 
     <Fact>

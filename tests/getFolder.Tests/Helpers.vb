@@ -65,7 +65,8 @@ Module Helpers
 
     ''' <summary>
     ''' Runs a job while a timer answers its dialogs: a message box is closed with its first button
-    ''' (OK or Yes) and its text kept; a folder or file dialog answers OK with the given path.
+    ''' (OK or Yes) and its text kept; a folder or file dialog answers OK with the given path, and
+    ''' an input box with it as its text.
     ''' Returns the texts of the message boxes.
     ''' </summary>
     Function Answering(job As Action, Optional chosenPath As String = Nothing) As List(Of String)
@@ -87,6 +88,9 @@ Module Helpers
                             CType(owner, FolderBrowserDialog).SelectedPath = chosenPath
                             f.DialogResult = DialogResult.OK
                         End If
+                    ElseIf f.GetType() Is GetType(Form) AndAlso f.AcceptButton IsNot Nothing Then
+                        f.Controls.OfType(Of TextBox)().Single().Text = chosenPath
+                        f.AcceptButton.PerformClick()
                     End If
                 Next
             End Sub

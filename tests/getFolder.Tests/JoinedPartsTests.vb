@@ -23,14 +23,39 @@ Public Class JoinedPartsTests
     End Sub
 
     <Fact>
+    Sub CompareFolderListsAFileOver2GbOverwritesADifferingFileAndQuotesACommaInTheCsv()
+        Dim left = NewFolder("same.txt", "new", "c,d.txt", "c")
+        Dim right = NewFolder("same.txt", "old text")
+        Using big As New FileStream(Path.Combine(left, "big.bin"), FileMode.Create)
+            big.SetLength(3L * 1024 * 1024 * 1024)
+        End Using
+        ListFolder(left).CompareFolderToolStripMenuItem.PerformClick()
+        Dim compare = Forms().frmCompareFolders
+        Answering(Sub() compare.btnOpenRightFolder.PerformClick(), right)
+        compare.btnRefresh.PerformClick()
+        Dim leftRow = Function(name As String) compare.dgLeftFolder.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = name)
+        Assert.Equal(3 * 1024 * 1024, CInt(leftRow("big.bin").Cells(1).Value))
+
+        compare.dgLeftFolder.ClearSelection()
+        leftRow("same.txt").Selected = True
+        compare.btnSendLeftToRight.PerformClick()
+        Assert.Equal("new", File.ReadAllText(Path.Combine(right, "same.txt")))
+
+        Dim csv = Path.Combine(NewFolder(), "compare.csv")
+        Answering(Sub() compare.btnExportCsv.PerformClick(), csv)
+        Assert.Contains("""c,d.txt"",0,,,,", File.ReadAllLines(csv))
+        compare.Close()
+    End Sub
+
+    <Fact>
     Sub TreeTxtIsOfferedAndListsEveryFileOfTheGrid()
         Dim folder = NewFolder("a.txt", "a", "b.txt", "b", "c.txt", "c")
         Dim form = ListFolder(folder)
         Assert.True(form.TreeStructuredTxtFileToolStripMenuItem.Available)
         Dim target = NewFolder()
 
-        Answering(Sub() form.TreeStructuredTxtFileToolStripMenuItem.PerformClick(), Path.Combine(target, "tree"))
-        Dim lines = File.ReadAllLines(Directory.GetFiles(target).Single())
+        Answering(Sub() form.TreeStructuredTxtFileToolStripMenuItem.PerformClick(), Path.Combine(target, "tree.txt"))
+        Dim lines = File.ReadAllLines(Path.Combine(target, "tree.txt"))
         Assert.Equal(folder, lines(0))
         For Each name In {"a.txt", "b.txt", "c.txt"}
             Assert.Contains("     |-- " & name, lines)
@@ -71,6 +96,9 @@ Public Class JoinedPartsTests
         Assert.Equal({"2 files copied"}, Answering(Sub() form.CopyAllImagesToToolStripMenuItem.PerformClick(), destination))
         Assert.Equal({"x.png", "y.jpg"}, Names(destination))
         Assert.True(File.Exists(Path.Combine(folder, "x.png")))
+
+        ' A name that the chosen folder already holds stops the copy with the error, not a count.
+        Assert.Contains("y.jpg", Answering(Sub() form.CopyAllImagesToToolStripMenuItem.PerformClick(), destination).Single())
     End Sub
 
 End Class

@@ -59,4 +59,32 @@ Public Class TextToolsTests
         replace.Close()
     End Sub
 
+    <Fact>
+    Sub MergeWritesTheTickedTextFilesIntoTheChosenFile()
+        Dim form = ListFolder(NewFolder("a.txt", "alpha", "b.txt", "beta", "c.log", "gamma"))
+        Dim target = Path.Combine(NewFolder(), "merged.txt")
+
+        Assert.Equal({"2 files marged"}, Answering(Sub() Raise(form, "MargeTxtFilesToolStripMenuItem_Click", form, EventArgs.Empty), target))
+        Dim merged = File.ReadAllText(target)
+        Assert.Contains("alpha", merged)
+        Assert.Contains("beta", merged)
+        Assert.DoesNotContain("gamma", merged)
+    End Sub
+
+    <Fact>
+    Sub RegularExpressionDeleteRemovesTheMatchingFilesAndReportsAnInvalidPatternAsFailure()
+        Dim folder = NewFolder("a1.txt", "a", "b.txt", "b")
+        ListFolder(folder)
+        Dim regex = Forms().frmOperationByRegularExpression
+        regex.Show()
+        regex.txtPattern.Text = "["
+        Assert.Equal({"-1 files done"}, Answering(Sub() regex.btnOk.PerformClick()))
+
+        regex = Forms().frmOperationByRegularExpression
+        regex.Show()
+        regex.txtPattern.Text = "\d"
+        Assert.Equal({"1 files done"}, Answering(Sub() regex.btnOk.PerformClick()))
+        Assert.Equal({"b.txt"}, Names(folder))
+    End Sub
+
 End Class

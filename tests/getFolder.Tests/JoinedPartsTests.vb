@@ -32,13 +32,13 @@ Public Class JoinedPartsTests
         ListFolder(left).CompareFolderToolStripMenuItem.PerformClick()
         Dim compare = Forms().frmCompareFolders
         Answering(Sub() compare.btnOpenRightFolder.PerformClick(), right)
-        compare.btnRefresh.PerformClick()
+        Assert.Empty(Answering(Sub() compare.btnRefresh.PerformClick()))
         Dim leftRow = Function(name As String) compare.dgLeftFolder.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = name)
         Assert.Equal(3 * 1024 * 1024, CInt(leftRow("big.bin").Cells(1).Value))
 
         compare.dgLeftFolder.ClearSelection()
         leftRow("same.txt").Selected = True
-        compare.btnSendLeftToRight.PerformClick()
+        Assert.Empty(Answering(Sub() compare.btnSendLeftToRight.PerformClick()))
         Assert.Equal("new", File.ReadAllText(Path.Combine(right, "same.txt")))
 
         Dim csv = Path.Combine(NewFolder(), "compare.csv")

@@ -197,8 +197,6 @@ Partial Public Class Form1
         Catch ex As Exception
             Throw
         End Try
-
-        Return Nothing
     End Function
 
     'uguale al metodo precedente, anche se
@@ -222,8 +220,6 @@ Partial Public Class Form1
         Catch ex As Exception
             Throw
         End Try
-
-        Return Nothing
     End Function
 
     'memorizzo in memoriaDurataria le estensioni che possono ricorrere all'interno della folder

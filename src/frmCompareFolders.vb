@@ -238,12 +238,9 @@ Public Class frmCompareFolders
             If Me.sDialog.ShowDialog() = DialogResult.OK Then
                 Dim leftPath As String = txtLeftFolderPath.Text
                 Dim rightPath As String = txtRightFolderPath.Text
-                Dim csvFileName As String = Me.sDialog.FileName
                 ' The extension is appended when the user leaves it off, so "report" is saved as
                 ' "report.csv".
-                If Not csvFileName.EndsWith(".csv", StringComparison.OrdinalIgnoreCase) Then
-                    csvFileName = csvFileName + ".csv"
-                End If
+                Dim csvFileName As String = Utils.nomeConEstensione(Me.sDialog.FileName, ".csv")
                 FileOpen(1, csvFileName, OpenMode.Output)
                 ' The header puts each folder path above its group of three columns. For example,
                 ' "C:\A,,,C:\B,," gives six fields.

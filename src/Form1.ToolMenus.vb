@@ -716,7 +716,7 @@ Partial Public Class Form1
     ' CREATE FOLDER FROM TEXT LIST
     Private Sub CreateFoldersFromTextListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateFoldersFromTextListToolStripMenuItem.Click
 
-        frmMakeNFoldervb.Show()
+        frmMakeNFolder.Show()
 
     End Sub
 

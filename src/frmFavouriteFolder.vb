@@ -19,7 +19,7 @@ Public Class frmFavouriteFolder
     ''' name at index N-1 of both favourites combos of Form1. Returns False when nothing is stored.
     ''' </summary>
     Public Function salvaPreferito() As Boolean
-        Dim preferito As New FavouriteFolderPbject(txtName.Text, txtPath.Text, "", "", Color.Empty)
+        Dim preferito As New FavouriteFolderObject(txtName.Text, txtPath.Text, "", "", Color.Empty)
         If preferito.getFolderName() = "" Or preferito.getPath() = "" Then
             MsgBox("Write a name and a path")
             Return False

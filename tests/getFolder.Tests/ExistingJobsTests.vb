@@ -231,7 +231,7 @@ Public Class ExistingJobsTests
     Sub MakeFoldersNumbersEachNameAndReportsAFolderThatCannotBeMade()
         Dim folder = NewFolder()
         ListFolder(folder).CreateFoldersFromTextListToolStripMenuItem.PerformClick()
-        Dim make = Forms().frmMakeNFoldervb
+        Dim make = Forms().frmMakeNFolder
         make.nUpDown.Value = 3
         make.txtString.Text = "dir_%i%"
         make.bCreate.PerformClick()

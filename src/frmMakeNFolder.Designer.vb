@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmMakeNFoldervb
+Partial Class frmMakeNFolder
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -87,7 +87,7 @@ Partial Class frmMakeNFoldervb
         Me.bClose.Text = "Close"
         Me.bClose.UseVisualStyleBackColor = True
         '
-        'frmMakeNFoldervb
+        'frmMakeNFolder
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -99,7 +99,7 @@ Partial Class frmMakeNFoldervb
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.nUpDown)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
-        Me.Name = "frmMakeNFoldervb"
+        Me.Name = "frmMakeNFolder"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "  Make n Folder"
         CType(Me.nUpDown, System.ComponentModel.ISupportInitialize).EndInit()

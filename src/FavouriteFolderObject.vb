@@ -1,7 +1,7 @@
 ''' <summary>
 ''' There are no setters, so every value is fixed once the constructor has run.
 ''' </summary>
-Public Class FavouriteFolderPbject
+Public Class FavouriteFolderObject
 
     Private folderName, path, parentGroup, icon As String
     Private colorValue As Drawing.Color

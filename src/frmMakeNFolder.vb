@@ -1,4 +1,4 @@
-Public Class frmMakeNFoldervb
+Public Class frmMakeNFolder
 
     Private Sub bClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bClose.Click
         Me.Close()

@@ -23,7 +23,7 @@ Public Class FileObject
         Me.size = file.Length
         Name = file.Name
         Me.Extension = file.Extension
-        Me.icon = fileUtils.setPictureFile(Me.Extension.ToString())
+        Me.icon = fileUtils.setPictureFile(Me.Extension)
         ' Dates and attributes are converted to text once, here, so the getters return this
         ' snapshot and never read the file again.
         Me.lastAccessTime = file.LastAccessTime

@@ -37,11 +37,11 @@ Partial Public Class Form1
                 row = lbFolder.Rows.Add
                 ' num counts only matching files, so column 0 numbers the shown rows from 1.
                 lbFolder.Rows(row).Cells(0).Value = CStr(num)
-                lbFolder.Rows(row).Cells(1).Value = CBool(True)
+                lbFolder.Rows(row).Cells(1).Value = True
                 lbFolder.Rows(row).Cells(2).Value = file.Name
                 lbFolder.Rows(row).Cells(3).Value = dimensione & "Kb"
                 lbFolder.Rows(row).Cells(4).Value = file.Extension
-                lbFolder.Rows(row).Cells(5).Value = setPictureFile(file.Extension.ToString())
+                lbFolder.Rows(row).Cells(5).Value = setPictureFile(file.Extension)
                 lbFolder.Rows(row).Cells(6).Value = file.LastAccessTime
                 lbFolder.Rows(row).Cells(7).Value = file.CreationTime
                 lbFolder.Rows(row).Cells(8).Value = file.Attributes
@@ -91,10 +91,10 @@ Partial Public Class Form1
             ' An unset cell compares equal to False here, so it becomes checked.
             If lbFolder.Rows(i).Cells(1).Value = False Then
 
-                lbFolder.Rows(i).Cells(1).Value = CBool(True)
+                lbFolder.Rows(i).Cells(1).Value = True
 
             Else
-                lbFolder.Rows(i).Cells(1).Value = CBool(False)
+                lbFolder.Rows(i).Cells(1).Value = False
 
             End If
         Next i

@@ -108,7 +108,7 @@ Partial Public Class Form1
                 ' leaving "*.png". Because that has no ";", it is filtered and the loop exits.
                 For i = 1 To tempEst.Length
                     If tempEst.Contains(";") Then
-                        If tempEst(i).ToString = ";" Then
+                        If tempEst(i) = ";" Then
                             estensione = tempEst.Substring(0, i)
                             filtraEstensioni(estensione)
                             If i = tempEst.Length Then

@@ -64,7 +64,7 @@ Partial Public Class Form1
                 lbFolder.Rows(rowIndex).Cells(3).Value = tf & "Kb"
                 ' Extension includes the leading dot and is empty for files without one.
                 lbFolder.Rows(rowIndex).Cells(4).Value = singoloFile.Extension
-                lbFolder.Rows(rowIndex).Cells(5).Value = setPictureFile(singoloFile.Extension.ToString)
+                lbFolder.Rows(rowIndex).Cells(5).Value = setPictureFile(singoloFile.Extension)
                 lbFolder.Rows(rowIndex).Cells(6).Value = singoloFile.LastAccessTime
                 lbFolder.Rows(rowIndex).Cells(7).Value = singoloFile.CreationTime
                 lbFolder.Rows(rowIndex).Cells(8).Value = singoloFile.Attributes

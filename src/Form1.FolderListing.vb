@@ -51,7 +51,7 @@ Partial Public Class Form1
                 End If
                 lbFolder.Rows(posizione).Cells(3).Value = convertiBytes(results)
                 lbFolder.Rows(posizione).Cells(4).Value = file.Extension
-                lbFolder.Rows(posizione).Cells(5).Value = setPictureFile(file.Extension.ToString)
+                lbFolder.Rows(posizione).Cells(5).Value = setPictureFile(file.Extension)
                 lbFolder.Rows(posizione).Cells(6).Value = file.LastAccessTime
                 lbFolder.Rows(posizione).Cells(7).Value = file.CreationTime
                 lbFolder.Rows(posizione).Cells(8).Value = file.Attributes
@@ -93,14 +93,14 @@ Partial Public Class Form1
         'crea la combobox del percorso parent della folder corrente
         For p As Integer = percorsoFolder.Length - 1 To Path.GetPathRoot(percorsoFolder).Length + 1 Step -1
             If percorsoFolder(p) = "\" Or percorsoFolder(p) = Path.DirectorySeparatorChar Then
-                lblFolder2.Items.Add(percorsoFolder.Substring(0, p).ToString)
+                lblFolder2.Items.Add(percorsoFolder.Substring(0, p))
             End If
         Next
 
         'aggiunge gli elementi alla combobox. Se c'è una "\" esce dal
         'ciclo della for. Altrimenti esce senza considerare la "\" e 
         'aggiunge gli ultimi caratteri
-        lblFolder2.Items.Add(percorsoFolder.Substring(0, Path.GetPathRoot(percorsoFolder).Length).ToString)
+        lblFolder2.Items.Add(percorsoFolder.Substring(0, Path.GetPathRoot(percorsoFolder).Length))
 
         ' A root such as "C:\" already ends in a backslash, so only longer paths get one appended.
         ' This keeps pFolder usable as a prefix for a child name.
@@ -390,7 +390,7 @@ Partial Public Class Form1
                     result = percorso.Substring(0, indice + 1)
                     Return result
                 End If
-                If percorso(indice).ToString = "\" Or percorso(indice) = Path.DirectorySeparatorChar Then
+                If percorso(indice) = "\" Or percorso(indice) = Path.DirectorySeparatorChar Then
                     result = percorso.Substring(0, indice)
                     Return result
                 End If
@@ -491,8 +491,8 @@ Partial Public Class Form1
         Dim drives As String() = IO.Directory.GetLogicalDrives()
         Dim d As String
         For Each d In drives
-            cbSelectDriver.Items.Add(d.ToString())
-            cbOpenDriver.Items.Add(d.ToString)
+            cbSelectDriver.Items.Add(d)
+            cbOpenDriver.Items.Add(d)
         Next
         ' Selecting index 0 assumes GetLogicalDrives returned at least one drive.
         cbSelectDriver.SelectedIndex = 0

@@ -369,7 +369,7 @@ Partial Public Class Form1
                     lbFolder.Rows.Item(GridcurrentRow).Cells(2).Value = find.Name
                     lbFolder.Rows.Item(GridcurrentRow).Cells(3).Value = Stringsize & "Kb"
                     lbFolder.Rows.Item(GridcurrentRow).Cells(4).Value = find.Extension
-                    lbFolder.Rows.Item(GridcurrentRow).Cells(5).Value = setPictureFile(find.Extension.ToString)
+                    lbFolder.Rows.Item(GridcurrentRow).Cells(5).Value = setPictureFile(find.Extension)
                     lbFolder.Rows.Item(GridcurrentRow).Cells(6).Value = find.LastAccessTime
                     lbFolder.Rows.Item(GridcurrentRow).Cells(7).Value = find.CreationTime
                     lbFolder.Rows.Item(GridcurrentRow).Cells(8).Value = find.Attributes

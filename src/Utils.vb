@@ -32,7 +32,7 @@ Public Class Utils
     Public Function joinDriveAndPath(ByVal drive As String, ByVal path As String) As String
         ' Any doubled backslash from the join collapses to one, so "D:\" and "backup" give
         ' "D:\\backup" and then "D:\backup".
-        Return String.Join("\", New String() {drive.ToString(), path.ToString()}).Replace("\\", "\")
+        Return String.Join("\", New String() {drive, path}).Replace("\\", "\")
     End Function
     ''' <summary>
     ''' The name chosen in a save dialog, with the extension (such as ".txt") added only when the

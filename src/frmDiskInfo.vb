@@ -44,8 +44,7 @@ Public Class frmDiskInfo
         Try
             ' Example: a = 900 and b = 1000 gives "90%". If anything throws, the function returns
             ' Nothing and the cell stays empty.
-            Dim c = (a * 100 / CLng(b.ToString)) & "%"
-            Return (c)
+            Return (a * 100 / b) & "%"
 
         Catch ex As Exception
 
@@ -64,10 +63,10 @@ Public Class frmDiskInfo
                 ' A drive that fails to read is skipped. The row is added only after both sizes
                 ' are read, so no partial row appears.
                 Try
-                    Dim pp As Integer = GetFreeSpace(drv.ToString)
-                    Dim dd As Integer = GetTotalSpace(drv.ToString)
+                    Dim pp As Integer = GetFreeSpace(drv)
+                    Dim dd As Integer = GetTotalSpace(drv)
                     Dim dr As Integer = dgvDisk.Rows.Add
-                    dgvDisk.Rows.Item(dr).Cells(0).Value = drv.ToString
+                    dgvDisk.Rows.Item(dr).Cells(0).Value = drv
                     dgvDisk.Rows.Item(dr).Cells(1).Value = percentuale(dd - pp, dd)
                     ' Compares in Long without dividing, so large sizes cannot overflow Integer.
                     ' For example, 900 used of 1000 gives 90000 >= 90000, so a drive at exactly
@@ -90,9 +89,9 @@ Public Class frmDiskInfo
             uu = tt - t
             Dim rr As Integer = dgvDisk.Rows.Add
             dgvDisk.Rows.Item(rr).Cells(0).Value = "Total:"
-            dgvDisk.Rows.Item(rr).Cells(2).Value = tt.ToString & " Mb"
-            dgvDisk.Rows.Item(rr).Cells(3).Value = uu.ToString & " Mb"
-            dgvDisk.Rows.Item(rr).Cells(4).Value = t.ToString & " Mb"
+            dgvDisk.Rows.Item(rr).Cells(2).Value = tt & " Mb"
+            dgvDisk.Rows.Item(rr).Cells(3).Value = uu & " Mb"
+            dgvDisk.Rows.Item(rr).Cells(4).Value = t & " Mb"
         Catch ex As Exception
 
         End Try

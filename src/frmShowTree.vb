@@ -20,14 +20,14 @@ Public Class frmShowTree
             '' Add files if showfiles is True
             If showfiles = True Then
                 If d.GetFiles("*.*").Length = 0 Then      '--- checks if there are NO files ---'
-                    rtfTree.AppendText(New String(Convert.ToChar(vbTab), level * 2 + 1) _
+                    rtfTree.AppendText(New String(ControlChars.Tab, level * 2 + 1) _
                       & "*** No files in folder ***" & vbCrLf)
                 Else
                     'add files for this parent node. '--- checks if there ARE files ---'
                     For Each file In d.GetFiles()
 
-                        strTabs = CStr(New String(Convert.ToChar(vbTab), level * 2 + 1))
-                        strTabs = CStr(strTabs & file.Name)
+                        strTabs = New String(ControlChars.Tab, level * 2 + 1)
+                        strTabs = strTabs & file.Name
                         rtfTree.AppendText(strTabs & vbCrLf)
                     Next
                 End If
@@ -38,7 +38,7 @@ Public Class frmShowTree
 
                 ' A folder is printed before the depth check, so folders at maxLevel appear but
                 ' are not opened.
-                rtfTree.AppendText(New String(Convert.ToChar(vbTab), level * 2 + 1) & m & vbCrLf)
+                rtfTree.AppendText(New String(ControlChars.Tab, level * 2 + 1) & m & vbCrLf)
                 If level = maxLevel Then
                     Continue For
                 End If
